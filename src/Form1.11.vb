@@ -3,6 +3,10 @@ Imports System.Math
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    Dim rvsa, rvsb, rvsx2, rvsxort, rvsxy, rvsy, rvsy2, rvsyort, tsst, tssh, tssr, tsdr, tsdh, tsdt, tmsr, tmsh, tfdegeri, tsyx, cyo, xgay, xgaxy As Decimal
+    Dim testhata As Boolean
+    Dim gereksizlabu As Integer
+
 
 #Region "GRAFİKLER"
 

@@ -430,7 +430,7 @@ Partial Public Class Form1
     ''' Clears every result box of the t part and enables cktalfa, so stale values are not shown
     ''' next to a new choice and the alpha has to be picked again.
     ''' </summary>
-    Private Sub cktkats_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub cktkats_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cktkats.SelectedIndexChanged
         cktalfa.Enabled = True
         cktttablo.Text = ""
         ckthsifir.Text = ""

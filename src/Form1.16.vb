@@ -38,7 +38,7 @@ Partial Public Class Form1
     ''' before matching; alpha 0.05 selects the 0.025 column. If no header matches, sutun keeps the
     ''' value from the previous lookup.
     ''' </summary>
-    Private Sub cktalfa_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cktalfa_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cktalfa.SelectedIndexChanged
         For h = 0 To 7
             If (Convert.ToDecimal(cktalfa.Text) / 2 = ttdgv.Rows(0).Cells(h).Value) Then
                 sutun = h
@@ -85,7 +85,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub gaTalfa_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub gaTalfa_SelectedIndexChanged(sender As Object, e As EventArgs) Handles gaTalfa.SelectedIndexChanged
 
         ' All six model options use cn - 2 degrees of freedom. Every other case uses rvsn - 2.
         If buhar.Checked = True Or karesel.Checked = True Or hoerl.Checked = True Or thoerl.Checked = True Or karskare.Checked = True Or isik.Checked = True Then
@@ -193,7 +193,7 @@ Partial Public Class Form1
     ''' Changing the coefficient clears every result and enables alpha. The interval is only
     ''' recomputed when alpha is picked again.
     ''' </summary>
-    Private Sub cgakats_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cgakats_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cgakats.SelectedIndexChanged
         cgaalfa.Enabled = True
         cgatablo.Text = ""
         cgaK.Text = ""
@@ -205,7 +205,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub cgaalfa_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cgaalfa_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cgaalfa.SelectedIndexChanged
 
         For h = 0 To 7
             If (Convert.ToDecimal(cgaalfa.Text) / 2 = ttdgv.Rows(0).Cells(h).Value) Then

@@ -8,11 +8,14 @@ Imports System.Windows.Forms.DataVisualization.Charting
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    Dim denklemdüzeltmecevabi As MsgBoxResult
+
     ''' <summary>
     ''' This runs on every click on the tab strip, not only when the tab changes. Clicking the
     ''' current tab again redoes the refit and redraws both charts.
     ''' </summary>
     Private Sub TabControl2_Click(sender As Object, e As EventArgs) Handles TabControl2.Click
+        Dim x As Double
         ' Tabs 4 and 5 need the parameter test results, so while tayorum2 is empty the user is
         ' sent to tab 1 instead. After SelectTab(1) the index is 1, so the tab 5 check below does
         ' not fire as well.

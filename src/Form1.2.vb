@@ -1,6 +1,8 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    Dim xenb, xenk, yenb, yenk As Decimal
+
 #Region "Basic Statistic Panel"
     ''' <summary>
     ''' Fills the panel's text boxes with statistics from column 0 (X) and column 1 (Y), gated first

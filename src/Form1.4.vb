@@ -5,6 +5,12 @@ Imports System.Windows.Forms.DataVisualization.Charting
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    Dim xx, xx2, yy, yy2, xxyy, xxo, yyo As Double
+    Dim xxgicik, yygicik, rbninisareti, coka, cokb, cokc, cokr, cokrkare, rvsc, rvsx1y, rvsx2y, enbbul As Decimal
+    Dim cokdenk As String
+    Dim cokhata As Boolean
+    Dim enbdenklem As Integer
+
     Private Sub rh_Click(sender As System.Object, e As System.EventArgs) Handles rh.Click
 
         If lisanspatlamadurumu = True Then

@@ -3,6 +3,9 @@ Imports System.Data.OleDb
 Partial Public Class Form1
     Inherits Form
 
+    Dim xdegeri, ydegeri As Decimal
+    Dim cvp As Double
+
     ''' <summary>
     ''' Solves the checked model for X from a Y the user types, using the coefficients in the ra and
     ''' rb text boxes. Each model is a separate If, so every checked model prompts and shows its own

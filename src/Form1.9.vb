@@ -7,7 +7,10 @@ Imports System.Net.NetworkInformation
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form1_Load(sender As System.Object, e As System.EventArgs)
+    Dim aa, kod, koda, kodb, kodf, tarih1 As String
+    Dim mail As MailMessage
+
+    Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
         Me.Ftable120TableAdapter.Fill(Me._ftable3_120DataSet15.ftable120)
         Me.Ftable60TableAdapter.Fill(Me._ftable3_120DataSet14.ftable60)
         Me.Ftable40TableAdapter.Fill(Me._ftable3_120DataSet13.ftable40)

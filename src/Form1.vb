@@ -87,7 +87,7 @@ Partial Public Class Form1
     ''' Same licence check as the DataGridView1 handler, but it turns on Button4 and Button7 instead
     ''' and leaves veriduzenle as it is.
     ''' </summary>
-    Private Sub DataGridView3_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
+    Private Sub DataGridView3_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles DataGridView3.CellBeginEdit
         Button4.Enabled = True
         Button7.Enabled = True
         ' Any change to the label text or the message here must also be made in the DataGridView1

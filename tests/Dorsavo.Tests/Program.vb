@@ -1,0 +1,77 @@
+Imports System.Threading
+
+''' <summary>
+''' Starts the program as Form1.Main does, on its own STA thread, and lets the tests work on the
+''' shown default instance of Form1 on that thread. A timer on that thread answers the modal
+''' windows (message boxes, input boxes, the exception dialog) and keeps what they said.
+''' </summary>
+Friend Module Program
+    Private anaForm As Dorsavo.Form1
+    Private ReadOnly hazir As New ManualResetEventSlim()
+
+    ''' <summary>Texts typed into the next input boxes, in order.</summary>
+    Friend ReadOnly Answers As New Queue(Of String)
+    ''' <summary>Buttons pressed in the next modal windows; Yes, OK or Ignore when empty.</summary>
+    Friend ReadOnly Replies As New Queue(Of DialogResult)
+    ''' <summary>The caption and texts of every modal window answered so far.</summary>
+    Friend ReadOnly Seen As New List(Of String)
+
+    Friend Function Form1() As Dorsavo.Form1
+        If anaForm Is Nothing Then
+            Dim ui As New Thread(AddressOf Baslat)
+            ui.SetApartmentState(ApartmentState.STA)
+            ui.IsBackground = True
+            ui.Start()
+            If Not hazir.Wait(60000) Then Throw New TimeoutException("Form1 was not shown.")
+        End If
+        Return anaForm
+    End Function
+
+    Private Sub Baslat()
+        Dim zamanlayici As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler zamanlayici.Tick, AddressOf Yanitla
+        zamanlayici.Start()
+        GetType(Dorsavo.Form1).GetMethod("Main").Invoke(Nothing, Nothing)
+    End Sub
+
+    ''' <summary>Runs the action on the program's thread and returns the modal texts it raised.</summary>
+    Friend Function Run(ByVal action As Action(Of Dorsavo.Form1)) As List(Of String)
+        Dim f = Form1()
+        Dim ilk = Seen.Count
+        f.Invoke(Sub() action(f))
+        Return Seen.Skip(ilk).ToList()
+    End Function
+
+    Private Sub Yanitla(ByVal sender As Object, ByVal e As EventArgs)
+        If anaForm Is Nothing AndAlso Dorsavo.My.MyProject.Forms.Form1.Visible Then
+            anaForm = Dorsavo.My.MyProject.Forms.Form1
+            hazir.Set()
+        End If
+        For Each pencere As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not pencere.Modal OrElse Not pencere.Visible Then Continue For
+            Dim metinler As New List(Of String) From {pencere.Text}
+            Dim dugmeler As New List(Of Button)
+            Dim kutu As TextBox = Nothing
+            Topla(pencere, metinler, dugmeler, kutu)
+            Seen.Add(String.Join(" | ", metinler.Where(Function(m) m <> "")))
+            If kutu IsNot Nothing AndAlso Answers.Count > 0 Then kutu.Text = Answers.Dequeue()
+            Dim istenen = If(Replies.Count > 0, {Replies.Dequeue()}, {DialogResult.Yes, DialogResult.OK, DialogResult.Ignore})
+            Dim dugme = istenen.Select(Function(d) dugmeler.FirstOrDefault(Function(b) b.DialogResult = d)).FirstOrDefault(Function(b) b IsNot Nothing)
+            If dugme IsNot Nothing Then dugme.PerformClick() Else pencere.DialogResult = istenen(0)
+        Next
+    End Sub
+
+    Private Sub Topla(ByVal ana As Control, ByVal metinler As List(Of String), ByVal dugmeler As List(Of Button), ByRef kutu As TextBox)
+        For Each c As Control In ana.Controls
+            If Not c.Visible Then Continue For
+            If TypeOf c Is Button Then
+                dugmeler.Add(c)
+            ElseIf TypeOf c Is TextBox AndAlso kutu Is Nothing AndAlso Not CType(c, TextBox).ReadOnly Then
+                kutu = c
+            ElseIf c.Text <> "" Then
+                metinler.Add(c.Text)
+            End If
+            Topla(c, metinler, dugmeler, kutu)
+        Next
+    End Sub
+End Module
