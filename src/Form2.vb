@@ -50,10 +50,8 @@ Public Class Form2
             ' These headers ("Y", "X1", "X2", ...) are what duzdegisken.Text is compared with in
             ' Calculate. A data group transforms only if its name matches one of them exactly.
             duzveri.ColumnCount = Form1.DataGridView1.ColumnCount
-            duzveri.Columns(0).HeaderText = "Y"
-            For i = 1 To duzveri.ColumnCount - 1
-                duzveri.Columns(i).HeaderText = "X" & i
-            Next
+            duzveri.Columns(1).HeaderText = "Y"
+            duzveri.Columns(0).HeaderText = "X1"
             duzveri.RowCount = Form1.DataGridView1.RowCount
             For i = 0 To duzveri.RowCount - 2
                 For j = 0 To duzveri.ColumnCount - 1

@@ -42,6 +42,25 @@ Friend Module Program
         Return Seen.Skip(ilk).ToList()
     End Function
 
+    ''' <summary>Takes the state of a registered copy of the given tier, with no data.</summary>
+    Friend Sub Registered(ByVal f As Dorsavo.Form1, Optional ByVal tier As String = "Prefect Licence")
+        f.lisansturu.Text = tier
+        f.Label38.Text = "Owner: Test Licence Type: " & tier
+        f.TabControl1.SelectTab(0)
+        f.DataGridView1.Rows.Clear()
+    End Sub
+
+    ''' <summary>Types the rows into the grid as a user would: the first cell's edit enables the buttons.</summary>
+    Friend Sub Type(ByVal grid As DataGridView, ByVal ParamArray rows As String())
+        For Each satir In rows
+            grid.Rows.Add(satir.Split(" "c))
+        Next
+        grid.CurrentCell = grid.Rows(0).Cells(0)
+        grid.BeginEdit(True)
+        grid.EndEdit()
+        grid.ClearSelection()
+    End Sub
+
     Private Sub Yanitla(ByVal sender As Object, ByVal e As EventArgs)
         If anaForm Is Nothing AndAlso Dorsavo.My.MyProject.Forms.Form1.Visible Then
             anaForm = Dorsavo.My.MyProject.Forms.Form1
@@ -53,6 +72,10 @@ Friend Module Program
             Dim dugmeler As New List(Of Button)
             Dim kutu As TextBox = Nothing
             Topla(pencere, metinler, dugmeler, kutu)
+            ' Mono's message box draws its text itself and keeps it in a field of its own.
+            For Each alan In pencere.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                If alan.FieldType Is GetType(String) AndAlso pencere.GetType().Name = "MessageBoxForm" Then metinler.Add(alan.GetValue(pencere))
+            Next
             Seen.Add(String.Join(" | ", metinler.Where(Function(m) m <> "")))
             If kutu IsNot Nothing AndAlso Answers.Count > 0 Then kutu.Text = Answers.Dequeue()
             Dim istenen = If(Replies.Count > 0, {Replies.Dequeue()}, {DialogResult.Yes, DialogResult.OK, DialogResult.Ignore})
