@@ -781,6 +781,16 @@ Partial Class Form1
         Me.DataGridView7.Visible = False
         Me.DataGridView8.Visible = False
         '
+        'The result grids are filled by code, every row of them: none has a row for the user to add
+        '(Mono keeps no value in that row).
+        '
+        Me.DataGridView2.AllowUserToAddRows = False
+        Me.DataGridView4.AllowUserToAddRows = False
+        Me.DataGridView5.AllowUserToAddRows = False
+        Me.DataGridView6.AllowUserToAddRows = False
+        Me.DataGridView7.AllowUserToAddRows = False
+        Me.DataGridView8.AllowUserToAddRows = False
+        '
         'TabPage1
         '
         Me.TabPage1.Controls.Add(Me.GroupBox2)

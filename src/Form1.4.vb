@@ -857,7 +857,7 @@ Partial Public Class Form1
                     rb.Text = cokb
                     rr.Text = cokr
                     rrkare.Text = cokrkare
-                    rd.Text = "Y = " & coka & "*x^(" & cokb & "*x)"
+                    rd.Text = "Y = " & ra.Text & "*x^(" & rb.Text & "*x)"
 
                     ' At this point ykare, yort, sadey, xy, xkare and xort still describe the
                     ' transformed columns, not the raw data.
@@ -927,7 +927,7 @@ Partial Public Class Form1
                     rb.Text = cokb
                     rr.Text = cokr
                     rrkare.Text = cokrkare
-                    rd.Text = "Y = " & coka & "*x^(" & cokb & "/x)"
+                    rd.Text = "Y = " & ra.Text & "*x^(" & rb.Text & "/x)"
 
                     rvsy2 = ykare.Text
                     rvsn = n.Text
@@ -1002,7 +1002,7 @@ Partial Public Class Form1
                     rc.Text = cokc
                     rr.Text = cokr
                     rrkare.Text = cokrkare
-                    rd.Text = "Y = " & coka & "*(" & cokb & "^x)*x^" & cokc
+                    rd.Text = "Y = " & ra.Text & "*(" & rb.Text & "^x)*x^" & rc.Text
 
                     Dim satir2 As Integer
                     For satir2 = 0 To DataGridView1.RowCount - 2
@@ -1065,7 +1065,7 @@ Partial Public Class Form1
                     rc.Text = cokc
                     rr.Text = cokr
                     rrkare.Text = cokrkare
-                    rd.Text = "Y = " & coka & "*(" & cokb & "^(1/x))*x^" & cokc
+                    rd.Text = "Y = " & ra.Text & "*(" & rb.Text & "^(1/x))*x^" & rc.Text
                     Dim satir2 As Integer
                     For satir2 = 0 To DataGridView1.RowCount - 2
                         rvsy2 += DataGridView3.Rows(satir2).Cells(0).Value

@@ -61,6 +61,29 @@ Friend Module Program
         grid.ClearSelection()
     End Sub
 
+    ''' <summary>Clicks a tab as a user would: selects it, then raises the control's Click.</summary>
+    Friend Sub ClickTab(ByVal tabs As TabControl, ByVal index As Integer)
+        tabs.SelectTab(index)
+        Raise(tabs, "OnClick")
+    End Sub
+
+    ''' <summary>Raises a control's event (OnClick, OnEnter …) as the window system would.</summary>
+    Friend Sub Raise(ByVal control As Control, ByVal method As String)
+        GetType(Control).GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(control, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Types the rows, calculates the basic statistics and fits the model on the Non-Linear tab.</summary>
+    Friend Sub Fit(ByVal f As Dorsavo.Form1, ByVal model As String, ByVal rows As String())
+        Registered(f)
+        Type(f.DataGridView1, rows)
+        f.Temelistatistik.PerformClick()
+        f.TabControl1.SelectTab(1)
+        Raise(f.GroupBox4, "OnEnter")
+        f.Button10.PerformClick()
+        CType(f.GroupBox4.Controls(model), RadioButton).Checked = True
+        f.rh.PerformClick()
+    End Sub
+
     Private Sub Yanitla(ByVal sender As Object, ByVal e As EventArgs)
         If anaForm Is Nothing AndAlso Dorsavo.My.MyProject.Forms.Form1.Visible Then
             anaForm = Dorsavo.My.MyProject.Forms.Form1
