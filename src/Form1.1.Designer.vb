@@ -773,17 +773,38 @@ Partial Class Form1
         CType(Me.DataGridView8, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'DataGridView5 ... DataGridView8 are helper grids of the multiple regression, out of sight
-        'beyond the form's edge; hidden, they are never painted (Mono's grid cannot paint them).
+        'DataGridView5 ... DataGridView8 (multiple regression) and ttdgv (the t table) are helper
+        'grids out of sight beyond the edge; hidden, Mono's grid neither paints them, which it cannot
+        'do for these, nor binds ttdgv again when the Tests tab first shows, which fails.
         '
+        Me.ttdgv.Visible = False
         Me.DataGridView5.Visible = False
         Me.DataGridView6.Visible = False
         Me.DataGridView7.Visible = False
         Me.DataGridView8.Visible = False
         '
-        'The result grids are filled by code, every row of them: none has a row for the user to add
-        '(Mono keeps no value in that row).
+        'The result and table grids are filled by code, every row of them: none has a row for the
+        'user to add (Mono keeps no value in that row, and in a bound grid it hides the last record).
         '
+        Me.fdgv1.AllowUserToAddRows = False
+        Me.fdgv2.AllowUserToAddRows = False
+        Me.fdgv3.AllowUserToAddRows = False
+        Me.fdgv4.AllowUserToAddRows = False
+        Me.fdgv5.AllowUserToAddRows = False
+        Me.fdgv6.AllowUserToAddRows = False
+        Me.fdgv7.AllowUserToAddRows = False
+        Me.fdgv8.AllowUserToAddRows = False
+        Me.fdgv9.AllowUserToAddRows = False
+        Me.fdgv10.AllowUserToAddRows = False
+        Me.fdgv12.AllowUserToAddRows = False
+        Me.fdgv15.AllowUserToAddRows = False
+        Me.fdgv20.AllowUserToAddRows = False
+        Me.fdgv24.AllowUserToAddRows = False
+        Me.fdgv30.AllowUserToAddRows = False
+        Me.fdgv40.AllowUserToAddRows = False
+        Me.fdgv60.AllowUserToAddRows = False
+        Me.fdgv120.AllowUserToAddRows = False
+        Me.ttdgv.AllowUserToAddRows = False
         Me.DataGridView2.AllowUserToAddRows = False
         Me.DataGridView4.AllowUserToAddRows = False
         Me.DataGridView5.AllowUserToAddRows = False

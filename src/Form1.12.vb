@@ -229,12 +229,11 @@ Partial Public Class Form1
     Dim ttsd As Decimal
 
     Private Sub ttalfa_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ttalfa.SelectedIndexChanged
-        ' The three-parameter models take their t degrees of freedom from cn, and all other models
-        ' take them from rvsn.
+        ' The error degrees of freedom: n - 3 for the three-parameter models, n - 2 for the others.
         If buhar.Checked = True Or karesel.Checked = True Or hoerl.Checked = True Or thoerl.Checked = True Or karskare.Checked = True Or isik.Checked = True Then
-            ttsd = cn
+            ttsd = cn - 3
         Else
-            ttsd = rvsn
+            ttsd = rvsn - 2
         End If
         Dim sutun As Integer
         Dim satir As Integer
@@ -316,7 +315,7 @@ Partial Public Class Form1
         If buhar.Checked = True Or karesel.Checked = True Or hoerl.Checked = True Or thoerl.Checked = True Or karskare.Checked = True Or isik.Checked = True Then
             MsgBox("Correlation test just running with dual variable operation. Current model use more then 2 variables while linearization transaction. Test is unavailable.", MsgBoxStyle.Exclamation, "Unavailable Test")
         Else
-            ktsd = rvsn
+            ktsd = rvsn - 2
 
             Dim sutun As Integer
             Dim satir As Integer
@@ -387,10 +386,10 @@ Partial Public Class Form1
                 Me.satir = 41
                 kkttablo.Text = Convert.ToDecimal(ttdgv.Rows(Me.satir).Cells(Me.sutun).Value)
                 srk.Text = ((((1 - rvsrkare) / (rvsn - 2)) ^ 0.5))
-                ' Example: r² = 0.81 (r = 0.9), ρ' = 0.5 and n = 28 give 0.5·ln(10) - 0.5·ln(2) =
-                ' 0.8047, divided by √(1/25) = 0.2, so Z[r] ≈ 4.02. A ρ' of exactly 1 makes the
-                ' Decimal divisor zero and throws.
-                zrk.Text = ((((1 / 2) * Math.Log(1 + ((rvsrkare) ^ 0.5 / (1 - (rvsrkare) ^ 0.5)))) - ((1 / 2) * Math.Log(1 + ((Convert.ToDecimal(pussu.Text)) / (1 - (Convert.ToDecimal(pussu.Text))))))) / ((rvsn - 3) ^ (-1)) ^ 0.5)
+                ' Fisher's z. Example: r² = 0.81 (r = 0.9), ρ' = 0.5 and n = 28 give 0.5·ln(19) -
+                ' 0.5·ln(3) = 0.9229, divided by √(1/25) = 0.2, so Z[r] ≈ 4.61. A ρ' of exactly 1
+                ' makes the Decimal divisor zero and throws.
+                zrk.Text = ((((1 / 2) * Math.Log((1 + (rvsrkare) ^ 0.5) / (1 - (rvsrkare) ^ 0.5))) - ((1 / 2) * Math.Log((1 + Convert.ToDecimal(pussu.Text)) / (1 - (Convert.ToDecimal(pussu.Text)))))) / ((rvsn - 3) ^ (-1)) ^ 0.5)
                 ' |Z[r]| ≤ Z[table] means the sample correlation is reported as similar to ρ'.
                 If (-1) * Convert.ToDecimal(kkttablo.Text) <= Convert.ToDecimal(zrk.Text) Then
                     If Convert.ToDecimal(zrk.Text) <= Convert.ToDecimal(kkttablo.Text) Then

@@ -87,9 +87,9 @@ Partial Public Class Form1
 
     Private Sub gaTalfa_SelectedIndexChanged(sender As Object, e As EventArgs) Handles gaTalfa.SelectedIndexChanged
 
-        ' All six model options use cn - 2 degrees of freedom. Every other case uses rvsn - 2.
+        ' The six three-parameter models use cn - 3 degrees of freedom. Every other case uses rvsn - 2.
         If buhar.Checked = True Or karesel.Checked = True Or hoerl.Checked = True Or thoerl.Checked = True Or karskare.Checked = True Or isik.Checked = True Then
-            gasd = cn - 2
+            gasd = cn - 3
         Else
             gasd = rvsn - 2
         End If

@@ -42,10 +42,12 @@ Friend Module Program
         Return Seen.Skip(ilk).ToList()
     End Function
 
-    ''' <summary>Takes the state of a registered copy of the given tier, with no data.</summary>
+    ''' <summary>Takes the state of a registered copy of the given tier, with no data and no model chosen.</summary>
     Friend Sub Registered(ByVal f As Dorsavo.Form1, Optional ByVal tier As String = "Prefect Licence")
         f.lisansturu.Text = tier
         f.Label38.Text = "Owner: Test Licence Type: " & tier
+        f.TabControl1.SelectTab(1)
+        f.Button10.PerformClick()
         f.TabControl1.SelectTab(0)
         f.DataGridView1.Rows.Clear()
     End Sub
@@ -82,6 +84,12 @@ Friend Module Program
         f.Button10.PerformClick()
         CType(f.GroupBox4.Controls(model), RadioButton).Checked = True
         f.rh.PerformClick()
+    End Sub
+
+    ''' <summary>Chooses the combo's item so that its choice event runs, as a user's pick does.</summary>
+    Friend Sub Choose(ByVal combo As ComboBox, ByVal item As String)
+        If combo.Text = item Then combo.SelectedIndex = (combo.SelectedIndex + 1) Mod combo.Items.Count
+        combo.SelectedItem = item
     End Sub
 
     Private Sub Yanitla(ByVal sender As Object, ByVal e As EventArgs)
