@@ -75,12 +75,12 @@ Partial Public Class Form1
                 cktyorum2.Text = "Parameter is inconsistent."
             Else
                 cktyorum1.Text = "Absolute T[" & "K" & Mid(cktkats.Text, 2, 1) &
-                    "] is lower or equal to T[table] value, therefore with " & cktalfa.Text & " mean level, H(0) is implausible."
+                    "] is bigger then T[table] value, therefore with " & cktalfa.Text & " mean level, H(0) is implausible."
                 cktyorum2.Text = "Parameter is consistent."
             End If
         Else
             cktyorum1.Text = "Absolute T[" & "K" & Mid(cktkats.Text, 2, 1) &
-                "] is lower or equal to T[table] value, therefore with " & cktalfa.Text & " mean level, H(0) is implausible."
+                "] is bigger then T[table] value, therefore with " & cktalfa.Text & " mean level, H(0) is implausible."
             cktyorum2.Text = "Parameter is consistent."
         End If
     End Sub
