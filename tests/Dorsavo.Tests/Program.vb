@@ -39,7 +39,11 @@ Friend Module Program
         Dim f = Form1()
         Dim ilk = Seen.Count
         f.Invoke(Sub() action(f))
-        Return Seen.Skip(ilk).ToList()
+        Dim yeni = Seen.Skip(ilk).ToList()
+        ' An exception the window system caught shows the exception dialog: that is a failure too.
+        Dim hata = yeni.FirstOrDefault(Function(m) m.Contains("An unhandled exception has occurred"))
+        If hata IsNot Nothing Then Throw New Xunit.Sdk.XunitException(hata)
+        Return yeni
     End Function
 
     ''' <summary>Takes the state of a registered copy of the given tier, with no data and no model chosen.</summary>
@@ -93,10 +97,6 @@ Friend Module Program
     End Sub
 
     Private Sub Yanitla(ByVal sender As Object, ByVal e As EventArgs)
-        If anaForm Is Nothing AndAlso Dorsavo.My.MyProject.Forms.Form1.Visible Then
-            anaForm = Dorsavo.My.MyProject.Forms.Form1
-            hazir.Set()
-        End If
         For Each pencere As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not pencere.Modal OrElse Not pencere.Visible Then Continue For
             Dim metinler As New List(Of String) From {pencere.Text}
@@ -112,7 +112,13 @@ Friend Module Program
             Dim istenen = If(Replies.Count > 0, {Replies.Dequeue()}, {DialogResult.Yes, DialogResult.OK, DialogResult.Ignore})
             Dim dugme = istenen.Select(Function(d) dugmeler.FirstOrDefault(Function(b) b.DialogResult = d)).FirstOrDefault(Function(b) b IsNot Nothing)
             If dugme IsNot Nothing Then dugme.PerformClick() Else pencere.DialogResult = istenen(0)
+            Return
         Next
+        ' Ready once the window is shown and the start's own messages are answered.
+        If anaForm Is Nothing AndAlso Dorsavo.My.MyProject.Forms.Form1.Visible Then
+            anaForm = Dorsavo.My.MyProject.Forms.Form1
+            hazir.Set()
+        End If
     End Sub
 
     Private Sub Topla(ByVal ana As Control, ByVal metinler As List(Of String), ByVal dugmeler As List(Of Button), ByRef kutu As TextBox)
