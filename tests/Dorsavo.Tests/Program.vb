@@ -86,6 +86,7 @@ Friend Module Program
         f.TabControl1.SelectTab(1)
         Raise(f.GroupBox4, "OnEnter")
         f.Button10.PerformClick()
+        f.PictureBox2.Image = Nothing
         CType(f.GroupBox4.Controls(model), RadioButton).Checked = True
         f.rh.PerformClick()
     End Sub
