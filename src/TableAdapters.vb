@@ -10,7 +10,7 @@ Public Class CsvTableAdapter
 
     Public Property ClearBeforeFill As Boolean = True
 
-    Public Overridable Function Fill(ByVal dataTable As DataTable) As Integer
+    Public Function Fill(ByVal dataTable As DataTable) As Integer
         If ClearBeforeFill Then
             dataTable.Clear()
         End If

@@ -16,7 +16,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     End Enum
 
     Public Enum ChartColorPalette
-        None = 0
         Excel = 3
     End Enum
 
