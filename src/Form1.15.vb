@@ -418,12 +418,12 @@ Partial Public Class Form1
         ' comment to the alternative text.
         If Convert.ToDecimal(ctF.Text) <= Convert.ToDecimal(ctftablo.Text) Then
             ctfyorum1.Text = "F[0] value is lower or equal to F[table] value, therefore with " & ctfalfa.Text & " mean level, H(0) is plausible."
-            ' Copies the text of the chosen hypothesis box, so Hsifir and Halter have to be filled
+            ' Copies the text of the chosen hypothesis box, so ctHsifir and ctHalter have to be filled
             ' before an alpha is picked.
-            ctfyorum2.Text = Hsifir.Text
+            ctfyorum2.Text = ctHsifir.Text
         Else
             ctfyorum1.Text = "F[0] value is bigger then F[table] value, therefore with " & ctfalfa.Text & " mean level, H(0) is implausible."
-            ctfyorum2.Text = Halter.Text
+            ctfyorum2.Text = ctHalter.Text
         End If
     End Sub
     ''' <summary>

@@ -59,7 +59,7 @@ Public Class Form2
                 Next
             Next
             ' Hides the dialog when the first source cell is empty. The rest of Load still runs.
-            If Form1.DataGridView1.Rows(0).Cells(0).Value = "" Then Me.Hide()
+            If Convert.ToString(Form1.DataGridView1.Rows(0).Cells(0).Value) = "" Then Me.Hide()
             ' "k" is added first, so index 0 means the constant and index p means source column p
             ' - 1. The p - 1 lookups in Calculate depend on this order.
             islemdegiskeni.Items.Add("k")
@@ -91,7 +91,7 @@ Public Class Form2
                     duzveri.Rows(i).Cells(j).Value = Form1.DataGridView3.Rows(i).Cells(j).Value
                 Next
             Next
-            If Form1.DataGridView3.Rows(0).Cells(0).Value = "" Then Me.Hide()
+            If Convert.ToString(Form1.DataGridView3.Rows(0).Cells(0).Value) = "" Then Me.Hide()
             islemdegiskeni.Items.Add("k")
             For i = 0 To verigrubusayisi - 1
                 islemdegiskeni.Items.Add(Form1.DataGridView3.Columns(i).HeaderText)

@@ -126,6 +126,14 @@ Public Class DataInputTests
                                    d.Kaydet.PerformClick()
                                    Assert.Equal({2.5D, 5D, 7.5D}, Enumerable.Range(0, 3).Select(Function(i) CDec(f.DataGridView1.Rows(i).Cells(0).Value)))
                                    Assert.Equal("2,1", f.DataGridView1.Rows(0).Cells(1).Value)
+                                   f.veriduzenle.PerformClick()
+                                   d = Dorsavo.My.MyProject.Forms.Form2
+                                   d.duzdegisken.SelectedIndex = 0
+                                   d.islemdegiskeni.SelectedIndex = 1
+                                   d.islemler.SelectedIndex = 15
+                                   d.veridegistir.PerformClick()
+                                   d.Kaydet.PerformClick()
+                                   Assert.Equal({6.25D, 25D, 56.25D}, Enumerable.Range(0, 3).Select(Function(i) CDec(f.DataGridView1.Rows(i).Cells(0).Value)))
                                End Sub)
         Assert.Contains(seen, Function(m) m.Contains("Please enter parameter 'k'"))
     End Sub

@@ -69,6 +69,12 @@ Public Class MultipleRegressionTests
                         Program.Choose(f.ctfalfa, "0,05")
                         Assert.Equal("4,7374", f.ctftablo.Text)
                         Assert.Contains("H(0) is implausible", f.ctfyorum1.Text)
+                        Assert.Equal(f.ctHalter.Text, f.ctfyorum2.Text)
+                        Hesapla(f, {"6,5 1 3", "7,3 2 1", "8,3 3 4", "21,2 4 1", "20,8 5 5", "21,9 6 9", "10 7 2", "36,2 8 6", "25,7 9 5", "29,1 10 3"})
+                        Program.ClickTab(f.TabControl3, 1)
+                        Program.Choose(f.ctfalfa, "0,01")
+                        Assert.Contains("H(0) is plausible", f.ctfyorum1.Text)
+                        Assert.Equal(f.ctHsifir.Text, f.ctfyorum2.Text)
                     End Sub)
     End Sub
 
