@@ -397,6 +397,9 @@ Partial Public Class Form1
                             rvsxy = xy.Text
                             rvsxort = xort.Text
                             rvsx2 = xkare.Text
+                            ' A perfect linear fit leaves no residual, so the standard error of
+                            ' estimate is 0.
+                            If drrkare.Text = 1 Then SYX.Text = 0
 
                             ' se(a) = syx·√(1/n + x̄²/(Σx² − n·x̄²)) and se(b) = syx/√(Σx² −
                             ' n·x̄²). Example: x = 1..5 and syx = 1 give 55 − 45 = 10, se(b) ≈
@@ -422,6 +425,7 @@ Partial Public Class Form1
                             rvsxy = xy.Text
                             rvsxort = xort.Text
                             rvsx2 = xkare.Text
+                            If drrkare.Text = 1 Then SYX.Text = 0
 
                             sa.Text = Convert.ToDecimal(SYX.Text) * ((1 / rvsn) + ((rvsxort ^ 2) / (rvsx2 - (rvsn * (rvsxort ^ 2))))) ^ 0.5
                             sb.Text = Convert.ToDecimal(SYX.Text) / ((rvsx2 - (rvsn * (rvsxort ^ 2))) ^ 0.5)

@@ -21,6 +21,8 @@ Public Class TestsTabTests
                         Program.Choose(f.falfa, "0,05")
                         Assert.Equal("5,9874", f.ftablo.Text)
                         Assert.Contains("H(0) is implausible", f.fyorum1.Text)
+                        Ac(f, "1 2", "2 4", "3 6", "4 8")
+                        Assert.Equal({"0", "0", "0"}, {f.SYX.Text, f.sb.Text, f.gaSb.Text})
                     End Sub)
     End Sub
 
