@@ -37,7 +37,7 @@ Partial Public Class Form1
             MsgBox("Your licence is invalid, you cannot use that", MsgBoxStyle.Critical, "Licence is invalid!")
             Exit Sub
         Else
-            crytahmin.Enabled = True
+            crytahmin.Enabled = False
             Dim matrix(,), bagx(,), s(,), matrix001(,), k(,), devrikbag(,), matrix002(,) As Decimal
             Dim j, z, sayac, m, Sth, csr, csrdeg, s0 As Integer
 
@@ -204,8 +204,8 @@ Partial Public Class Form1
 
                     crdenklem.Text = "Y= "
                     ' Negative coefficients carry their own minus sign, so " + " is written only
-                    ' before non-negative ones. The separator after the intercept depends on the
-                    ' intercept's own sign.
+                    ' before non-negative ones. The intercept is always followed by a single
+                    ' space.
                     For m = 0 To Me.DataGridView2.RowCount - 1
                         If Me.DataGridView2.Rows(m).Cells(0).Value < 0 Then
                             If m = 0 Then
@@ -219,9 +219,9 @@ Partial Public Class Form1
                             End If
                         Else
                             If m = 0 Then
-                                crdenklem.Text = crdenklem.Text & Me.DataGridView2.Rows(m).Cells(0).Value & " + "
+                                crdenklem.Text = crdenklem.Text & Me.DataGridView2.Rows(m).Cells(0).Value & " "
                             ElseIf m = 1 Then
-                                crdenklem.Text = crdenklem.Text & Me.DataGridView2.Rows(m).Cells(0).Value & "*X" & m
+                                crdenklem.Text = crdenklem.Text & "+ " & Me.DataGridView2.Rows(m).Cells(0).Value & "*X" & m
                             ElseIf m = Me.DataGridView2.RowCount - 1 Then
                                 crdenklem.Text = crdenklem.Text & " + " & Me.DataGridView2.Rows(m).Cells(0).Value & "*X" & m
                             Else
@@ -265,6 +265,7 @@ Partial Public Class Form1
                     ' this throws.
                     crrkare.Text = 1 - ((cn - 1) / (cn - bagimsiz - 1) * (1 - Convert.ToDecimal(crrkare.Text)))
                     rvsrkare = crrkare.Text
+                    crytahmin.Enabled = True
 
                 Catch ex As Exception
                     MsgBox("During the matrix operation, an error was encountered. There are no inverse matrix. Please change the data group with 'Data Change' option or manually. Error: " + ex.Message, MsgBoxStyle.Exclamation, "Matrix Operation Error")
@@ -280,8 +281,8 @@ Partial Public Class Form1
             Me.cktyorum1.Text = ""
             Me.cktyorum2.Text = ""
             Me.betak2.Enabled = False
-            ' This block runs even when the first Try failed, using whatever the fields and grids
-            ' still hold from earlier.
+            ' This block runs only when the first Try succeeded, which also enables crytahmin.
+            If Not crytahmin.Enabled Then Exit Sub
             Try
                 ' Standard error of estimate, sqrt(SSE / (n − p − 1)).
                 cktsyx = (crSSH / ((cn - bagimsiz) - 1)) ^ (1 / 2)
@@ -341,13 +342,16 @@ Partial Public Class Form1
                 Next
                 Me.ListBox2.Items.Clear()
                 Me.ListBox3.Items.Clear()
-                ' Ranked betas are mapped back to their index by exact value, so two equal betas
-                ' are each listed twice.
+                ' Ranked betas are mapped back to their index by exact value. Each index is taken
+                ' once, so equal betas are listed once each.
+                Dim eslesti(bagimsiz - 1) As Boolean
                 For s0 = 0 To bagimsiz - 1
                     For z = 0 To bagimsiz - 1
-                        If geciciTablo(z) = jenegecici(s0) Then
+                        If Not eslesti(z) AndAlso geciciTablo(z) = jenegecici(s0) Then
+                            eslesti(z) = True
                             Me.ListBox2.Items.Add("β" + CStr(z + 1) + " = " + CStr(jenegecici(s0)))
                             Me.ListBox3.Items.Add("K" & (z + 1) & " = " & Me.DataGridView2.Rows(z + 1).Cells(0).Value)
+                            Exit For
                         End If
                     Next
                 Next
@@ -415,8 +419,10 @@ Partial Public Class Form1
 
         For j As Integer = 1 To bagimsiz
             ' InputBox returns text that is converted implicitly to Decimal. An empty entry, which
-            ' Cancel also returns, cannot be converted.
-            crythmn = InputBox("Enter X" & j & " :", "Y Prediction")
+            ' Cancel also returns, ends the prediction.
+            Dim girdi As String = InputBox("Enter X" & j & " :", "Y Prediction")
+            If girdi = "" Then Exit Sub
+            crythmn = girdi
             crytahmn += crythmn * Convert.ToDecimal(Me.DataGridView2.Rows(j).Cells(0).Value)
         Next
         MsgBox("I made a y value predict with your x value. The result is " + CStr(crytahmn), MsgBoxStyle.OkCancel + MsgBoxStyle.Information, "Predict Y")

@@ -28,6 +28,10 @@ Public Class MultipleRegressionTests
                                    Program.Answers.Enqueue("4")
                                    Program.Answers.Enqueue("2")
                                    f.crytahmin.PerformClick()
+                                   Program.Replies.Enqueue(DialogResult.Cancel)
+                                   f.crytahmin.PerformClick()
+                                   Hesapla(f, {"4,1 1 3", "2,8 2 1", "12,1 3 4", "9 4 1", "19,9 5 5", "31,1 6 9"})
+                                   Assert.Matches("^Y= -[0-9,]+ \+ [0-9,]+\*X1 \+ [0-9,]+\*X2$", f.crdenklem.Text)
                                End Sub)
         Assert.Contains(seen, Function(m) m.Contains("The result is 16,3984787"))
     End Sub
