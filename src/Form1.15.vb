@@ -26,10 +26,11 @@ Partial Public Class Form1
         ' 0.
         degiskensayisi = cn - bagimsiz - 1
         ' The message ties cn to the row count: bagimsiz = 3 needs at least 5 rows so that the
-        ' result is at least 1. The comparison at the end still runs after this message and uses
-        ' whatever ctftablo already holds.
+        ' result is at least 1. After this message the sub returns without running the
+        ' comparison at the end.
         If degiskensayisi <= 0 Then
             MsgBox("Count of row must be higher or equal to " & bagimsiz + 2, MsgBoxStyle.Exclamation, "Data Count is not enough!")
+            Exit Sub
         ElseIf bagimsiz = 2 Then
             ' Matches the combo text against the header strings. The labels in row 0 must read
             ' exactly like the ctfalfa items. If none matches, sutun keeps its old value.

@@ -44,9 +44,13 @@ Public Class MultipleRegressionTests
                                    Program.Answers.Enqueue("1")
                                    f.Button2.PerformClick()
                                    Hesapla(f, {"1 2 3", "2 3 5"})
+                                   Hesapla(f, {"4,1 1 3", "2,8 2 1", "12,1 3 4"})
+                                   f.TabControl3.SelectTab(1)
+                                   Program.Choose(f.ctfalfa, "0,05")
                                End Sub)
         Assert.Contains(seen, Function(m) m.Contains("This tab just calculate multiple regression"))
         Assert.Contains(seen, Function(m) m.Contains("Count of row must be higher or equal to independent variable count."))
+        Assert.Contains(seen, Function(m) m.Contains("Count of row must be higher or equal to 4"))
     End Sub
 
     <Fact>
