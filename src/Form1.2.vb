@@ -70,11 +70,11 @@ Partial Public Class Form1
 
                     Next
 
-                    ' Means go through Single, so they keep about 7 significant digits, and that
-                    ' rounded text is what the standard deviations below use. With no data rows n
-                    ' is 0, and 0 / 0 in Single gives NaN instead of throwing.
-                    xort.Text = Convert.ToSingle(sadex.Text) / Convert.ToSingle(n.Text)
-                    yort.Text = Convert.ToSingle(sadey.Text) / Convert.ToSingle(n.Text)
+                    ' Means go through Double, and that text is what the standard deviations below
+                    ' use. With no data rows n is 0, and 0 / 0 in Double gives NaN instead of
+                    ' throwing.
+                    xort.Text = Convert.ToDouble(sadex.Text) / Convert.ToDouble(n.Text)
+                    yort.Text = Convert.ToDouble(sadey.Text) / Convert.ToDouble(n.Text)
 
                     ' Population standard deviation from the sums: sqrt((Σx² − n·mean²) / n). For
                     ' x = 1, 2, 3: Σx² = 14 and mean = 2, so (14 − 12) / 3 = 0.667, giving about
@@ -90,7 +90,7 @@ Partial Public Class Form1
 
                     xenb = Nothing
                     For i = 0 To Val(DataGridView1.RowCount) - 2
-                        If Convert.ToDecimal(DataGridView1.Rows(i).Cells(0).Value) > xenb Then
+                        If i = 0 OrElse Convert.ToDecimal(DataGridView1.Rows(i).Cells(0).Value) > xenb Then
                             xenb = Convert.ToDecimal(DataGridView1.Rows(i).Cells(0).Value)
                         End If
                     Next
@@ -99,7 +99,7 @@ Partial Public Class Form1
 
                     yenb = Nothing
                     For i = 0 To Val(DataGridView1.RowCount) - 2
-                        If Convert.ToDecimal(DataGridView1.Rows(i).Cells(1).Value) > yenb Then
+                        If i = 0 OrElse Convert.ToDecimal(DataGridView1.Rows(i).Cells(1).Value) > yenb Then
                             yenb = Convert.ToDecimal(DataGridView1.Rows(i).Cells(1).Value)
                         End If
                     Next
@@ -108,7 +108,7 @@ Partial Public Class Form1
 
                     xenk = 99999999
                     For i = 0 To Val(DataGridView1.RowCount) - 2
-                        If Convert.ToDecimal(DataGridView1.Rows(i).Cells(0).Value) < xenk Then
+                        If i = 0 OrElse Convert.ToDecimal(DataGridView1.Rows(i).Cells(0).Value) < xenk Then
                             xenk = Convert.ToDecimal(DataGridView1.Rows(i).Cells(0).Value)
                         End If
 
@@ -117,7 +117,7 @@ Partial Public Class Form1
 
                     yenk = 99999999
                     For i = 0 To Val(DataGridView1.RowCount) - 2
-                        If Convert.ToDecimal(DataGridView1.Rows(i).Cells(1).Value) < yenk Then
+                        If i = 0 OrElse Convert.ToDecimal(DataGridView1.Rows(i).Cells(1).Value) < yenk Then
                             yenk = Convert.ToDecimal(DataGridView1.Rows(i).Cells(1).Value)
                         End If
                     Next
@@ -198,8 +198,8 @@ Partial Public Class Form1
 
                     Next
 
-                    xort.Text = Convert.ToSingle(sadex.Text) / Convert.ToSingle(n.Text)
-                    yort.Text = Convert.ToSingle(sadey.Text) / Convert.ToSingle(n.Text)
+                    xort.Text = Convert.ToDouble(sadex.Text) / Convert.ToDouble(n.Text)
+                    yort.Text = Convert.ToDouble(sadey.Text) / Convert.ToDouble(n.Text)
 
                     ssapmax.Text = ((xkare.Text - (n.Text * ((xort.Text) ^ 2))) / n.Text) ^ (0.5)
                     ossapmax.Text = ((xkare.Text - (n.Text * ((xort.Text) ^ 2))) / (n.Text - 1)) ^ (0.5)
@@ -209,7 +209,7 @@ Partial Public Class Form1
 
                     xenb = Nothing
                     For i = 0 To Val(DataGridView1.RowCount) - 2
-                        If Convert.ToDecimal(DataGridView1.Rows(i).Cells(0).Value) > xenb Then
+                        If i = 0 OrElse Convert.ToDecimal(DataGridView1.Rows(i).Cells(0).Value) > xenb Then
                             xenb = Convert.ToDecimal(DataGridView1.Rows(i).Cells(0).Value)
                         End If
                     Next
@@ -218,7 +218,7 @@ Partial Public Class Form1
 
                     yenb = Nothing
                     For i = 0 To Val(DataGridView1.RowCount) - 2
-                        If Convert.ToDecimal(DataGridView1.Rows(i).Cells(1).Value) > yenb Then
+                        If i = 0 OrElse Convert.ToDecimal(DataGridView1.Rows(i).Cells(1).Value) > yenb Then
                             yenb = Convert.ToDecimal(DataGridView1.Rows(i).Cells(1).Value)
                         End If
                     Next
@@ -227,7 +227,7 @@ Partial Public Class Form1
 
                     xenk = 99999999
                     For i = 0 To Val(DataGridView1.RowCount) - 2
-                        If Convert.ToDecimal(DataGridView1.Rows(i).Cells(0).Value) < xenk Then
+                        If i = 0 OrElse Convert.ToDecimal(DataGridView1.Rows(i).Cells(0).Value) < xenk Then
                             xenk = Convert.ToDecimal(DataGridView1.Rows(i).Cells(0).Value)
                         End If
 
@@ -236,7 +236,7 @@ Partial Public Class Form1
 
                     yenk = 99999999
                     For i = 0 To Val(DataGridView1.RowCount) - 2
-                        If Convert.ToDecimal(DataGridView1.Rows(i).Cells(1).Value) < yenk Then
+                        If i = 0 OrElse Convert.ToDecimal(DataGridView1.Rows(i).Cells(1).Value) < yenk Then
                             yenk = Convert.ToDecimal(DataGridView1.Rows(i).Cells(1).Value)
                         End If
                     Next
@@ -303,8 +303,8 @@ Partial Public Class Form1
 
                 Next
 
-                xort.Text = Convert.ToSingle(sadex.Text) / Convert.ToSingle(n.Text)
-                yort.Text = Convert.ToSingle(sadey.Text) / Convert.ToSingle(n.Text)
+                xort.Text = Convert.ToDouble(sadex.Text) / Convert.ToDouble(n.Text)
+                yort.Text = Convert.ToDouble(sadey.Text) / Convert.ToDouble(n.Text)
 
                 ssapmax.Text = ((xkare.Text - (n.Text * ((xort.Text) ^ 2))) / n.Text) ^ (0.5)
                 ossapmax.Text = ((xkare.Text - (n.Text * ((xort.Text) ^ 2))) / (n.Text - 1)) ^ (0.5)
@@ -314,7 +314,7 @@ Partial Public Class Form1
 
                 xenb = Nothing
                 For i = 0 To Val(DataGridView1.RowCount) - 2
-                    If Convert.ToDecimal(DataGridView1.Rows(i).Cells(0).Value) > xenb Then
+                    If i = 0 OrElse Convert.ToDecimal(DataGridView1.Rows(i).Cells(0).Value) > xenb Then
                         xenb = Convert.ToDecimal(DataGridView1.Rows(i).Cells(0).Value)
                     End If
                 Next
@@ -323,7 +323,7 @@ Partial Public Class Form1
 
                 yenb = Nothing
                 For i = 0 To Val(DataGridView1.RowCount) - 2
-                    If Convert.ToDecimal(DataGridView1.Rows(i).Cells(1).Value) > yenb Then
+                    If i = 0 OrElse Convert.ToDecimal(DataGridView1.Rows(i).Cells(1).Value) > yenb Then
                         yenb = Convert.ToDecimal(DataGridView1.Rows(i).Cells(1).Value)
                     End If
                 Next
@@ -332,7 +332,7 @@ Partial Public Class Form1
 
                 xenk = 99999999
                 For i = 0 To Val(DataGridView1.RowCount) - 2
-                    If Convert.ToDecimal(DataGridView1.Rows(i).Cells(0).Value) < xenk Then
+                    If i = 0 OrElse Convert.ToDecimal(DataGridView1.Rows(i).Cells(0).Value) < xenk Then
                         xenk = Convert.ToDecimal(DataGridView1.Rows(i).Cells(0).Value)
                     End If
 
@@ -341,7 +341,7 @@ Partial Public Class Form1
 
                 yenk = 99999999
                 For i = 0 To Val(DataGridView1.RowCount) - 2
-                    If Convert.ToDecimal(DataGridView1.Rows(i).Cells(1).Value) < yenk Then
+                    If i = 0 OrElse Convert.ToDecimal(DataGridView1.Rows(i).Cells(1).Value) < yenk Then
                         yenk = Convert.ToDecimal(DataGridView1.Rows(i).Cells(1).Value)
                     End If
                 Next

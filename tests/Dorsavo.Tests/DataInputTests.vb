@@ -16,6 +16,13 @@ Public Class DataInputTests
                         Assert.Equal(3.7019, CDbl(f.ossapmay.Text), 4)
                     End Sub)
         Assert.Equal({"6", "91", "362,52", "181,6", "21", "42", "3,5", "7", "6", "11,9", "1", "2,1"}, sonuc)
+        Program.Run(Sub(f)
+                        Program.Registered(f)
+                        Program.Type(f.DataGridView1, "-100004 2", "-100002 4,1", "-100001 5,9")
+                        f.Temelistatistik.PerformClick()
+                        Assert.Equal({"-100001", "-100004"}, {f.TextBox1.Text, f.enkx.Text})
+                        Assert.Equal(1.2472, CDbl(f.ssapmax.Text), 3)
+                    End Sub)
     End Sub
 
     <Theory>
