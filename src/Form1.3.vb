@@ -31,6 +31,10 @@ Partial Public Class Form1
                 drbninisareti = +1
             End If
             ' r² = (Σxy − n·x̄·ȳ)² / (Sxx·Syy). For the same data this gives 4² / (2·8) = 1.
+            If ygicik = 0 Then
+                MsgBox("All Y values are equal, so r² cannot be calculated.", MsgBoxStyle.Exclamation, "Equal Y Values")
+                Exit Sub
+            End If
             drrkare.Text = (((Convert.ToDecimal(xy.Text) - (Convert.ToDecimal(n.Text) * Convert.ToDecimal(xort.Text) * Convert.ToDecimal(yort.Text))) ^ 2) / (xgicik * ygicik))
             drr.Text = (Convert.ToDecimal(drrkare.Text) ^ 0.5) * drbninisareti
             drdenklem.Text = "Y= " & dra.Text & " + " & drb.Text & " * X"
@@ -44,11 +48,15 @@ Partial Public Class Form1
     End Sub
 
     Private Sub xtahmin_Click(sender As Object, e As EventArgs) Handles xtahmin.Click
-        ' x = (y − a) / b. A zero slope makes this division throw.
-        MsgBox("I made a x value predict with your y value. The result is " & ((InputBox("Enter Y:", "Predict X") - Convert.ToDecimal(dra.Text)) / Convert.ToDecimal(drb.Text)), MsgBoxStyle.OkCancel + MsgBoxStyle.Information, "Predict X")
+        ' x = (y − a) / b. A zero slope leaves x undefined, so no result is shown.
+        Dim girdiY As Double
+        If Not Double.TryParse(InputBox("Enter Y:", "Predict X"), girdiY) OrElse Convert.ToDecimal(drb.Text) = 0 Then Exit Sub
+        MsgBox("I made a x value predict with your y value. The result is " & ((girdiY - Convert.ToDecimal(dra.Text)) / Convert.ToDecimal(drb.Text)), MsgBoxStyle.OkCancel + MsgBoxStyle.Information, "Predict X")
     End Sub
 
     Private Sub ytahmin_Click(sender As Object, e As EventArgs) Handles ytahmin.Click
-        MsgBox("I made a y value predict with your x value. The result is " & (InputBox("Enter X:", "Predict Y") * Convert.ToDecimal(drb.Text) + Convert.ToDecimal(dra.Text)), MsgBoxStyle.OkCancel + MsgBoxStyle.Information, "Predict Y")
+        Dim girdiX As Double
+        If Not Double.TryParse(InputBox("Enter X:", "Predict Y"), girdiX) Then Exit Sub
+        MsgBox("I made a y value predict with your x value. The result is " & (girdiX * Convert.ToDecimal(drb.Text) + Convert.ToDecimal(dra.Text)), MsgBoxStyle.OkCancel + MsgBoxStyle.Information, "Predict Y")
     End Sub
 End Class

@@ -58,15 +58,19 @@ Public Class DataInputTests
     End Sub
 
     <Fact>
-    Public Sub LinearRegression_AsksForMoreThanTwoRows()
+    Public Sub LinearRegression_AsksForMoreThanTwoRowsAndUnequalYs()
         Dim seen = Program.Run(Sub(f)
                                    Program.Registered(f)
                                    Program.Type(f.DataGridView1, "1 2", "2 4")
                                    f.dra.Text = ""
                                    f.Temelistatistik.PerformClick()
                                    Assert.Equal("", f.dra.Text)
+                                   Program.Registered(f)
+                                   Program.Type(f.DataGridView1, "1 3", "2 3", "3 3")
+                                   f.Temelistatistik.PerformClick()
                                End Sub)
         Assert.Contains(seen, Function(m) m.Contains("you must enter more data"))
+        Assert.Contains(seen, Function(m) m.Contains("All Y values are equal"))
     End Sub
 
     <Fact>
@@ -80,6 +84,8 @@ Public Class DataInputTests
                                    f.xtahmin.PerformClick()
                                    Program.Answers.Enqueue("5")
                                    f.ytahmin.PerformClick()
+                                   Program.Replies.Enqueue(DialogResult.Cancel)
+                                   f.xtahmin.PerformClick()
                                    Program.Answers.Enqueue("Boy")
                                    Program.Answers.Enqueue("Kilo")
                                    f.Button1.PerformClick()
