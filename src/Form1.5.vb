@@ -12,10 +12,12 @@ Partial Public Class Form1
     ''' result. A cancelled or non-numeric entry cannot convert to a number and raises an exception.
     ''' </summary>
     Private Sub rxt_Click(sender As Object, e As EventArgs) Handles rxt.Click
-        ' This runs for every model, before the checks below. It inverts y = dra + drb·x as x = (y
-        ' − dra)/drb, and the checked model then prompts again. Example: dra=1, drb=2, y=7 gives
+        ' This runs only when no non-linear model is checked. It inverts y = dra + drb·x as x = (y
+        ' − dra)/drb. Example: dra=1, drb=2, y=7 gives
         ' 3.
-        MsgBox("I made a x value predict with your y value. The result is " + CStr((InputBox("Enter Y:", "Predict X") - Convert.ToDecimal(dra.Text)) / Convert.ToDecimal(drb.Text)), vbInformation + vbOKCancel, "Predict X")
+        If Not (kuv.Checked OrElse tkuv.Checked OrElse ustel.Checked OrElse tustel.Checked OrElse log.Checked OrElse tlog.Checked OrElse kok.Checked OrElse kars.Checked OrElse hiper.Checked OrElse loj.Checked OrElse buyuyen.Checked OrElse sreg.Checked OrElse mmk.Checked OrElse buhar.Checked OrElse karesel.Checked OrElse geo.Checked OrElse tgeo.Checked OrElse hoerl.Checked OrElse thoerl.Checked OrElse karskare.Checked OrElse isik.Checked) Then
+            MsgBox("I made a x value predict with your y value. The result is " + CStr((InputBox("Enter Y:", "Predict X") - Convert.ToDecimal(dra.Text)) / Convert.ToDecimal(drb.Text)), vbInformation + vbOKCancel, "Predict X")
+        End If
         If kuv.Checked = True Then
             ' Inverse of y = a·x^b: x = exp((ln y − ln a)/b). Y and a must be positive. Example:
             ' a=2, b=3, y=16 gives ln 8/3 = ln 2, so x = 2.

@@ -115,9 +115,9 @@ Public Class NonLinearTests
                                    Program.Answers.Enqueue("10")
                                    f.ryt.PerformClick()
                                    Program.Answers.Enqueue("300")
-                                   Program.Answers.Enqueue("300")
                                    f.rxt.PerformClick()
                                End Sub)
+        Assert.Single(seen, Function(m) m.Contains("Enter Y:"))
         Assert.Contains(seen, Function(m) m.Contains("The result is 299,99999"))
         Assert.Contains(seen, Function(m) m.Contains("The result is 10,0000") OrElse m.Contains("The result is 9,9999"))
     End Sub
