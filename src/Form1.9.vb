@@ -797,6 +797,9 @@ Partial Public Class Form1
             Catch ex As Exception
 
 
+            Finally
+                mail.Dispose()
+                SmtpServer.Dispose()
             End Try
 
         End If
