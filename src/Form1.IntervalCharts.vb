@@ -8,8 +8,6 @@ Imports System.Windows.Forms.DataVisualization.Charting
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Dim denklemdüzeltmecevabi As MsgBoxResult
-
     ''' <summary>
     ''' This runs on every click on the tab strip, not only when the tab changes. Clicking the
     ''' current tab again redoes the refit and redraws both charts.
@@ -21,14 +19,14 @@ Partial Public Class Form1
         ' not fire as well.
         If TabControl2.SelectedIndex = 4 Then
             If tayorum2.Text = "" Then
-                denklemdüzeltmecevabi = MsgBox("Before making spesific confidence intervals, you must test parameters, i redirected you to that tap.", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Test Priority")
+                MsgBox("Before making spesific confidence intervals, you must test parameters, i redirected you to that tap.", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Test Priority")
                 TabControl2.SelectTab(1)
             End If
         End If
 
         If TabControl2.SelectedIndex = 5 Then
             If tayorum2.Text = "" Then
-                denklemdüzeltmecevabi = MsgBox("Before making spesific prediction intervals, you must test parameters, i redirected you to that tap.", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Test Priority")
+                MsgBox("Before making spesific prediction intervals, you must test parameters, i redirected you to that tap.", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Test Priority")
                 TabControl2.SelectTab(1)
             End If
         End If

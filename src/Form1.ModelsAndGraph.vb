@@ -4,19 +4,18 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' State shared by handlers: civip holds the last delete-confirmation answer, cokhat marks data
-    ''' the linearization check rejects, and LojL holds the logistic limit used when drawing.
+    ''' State shared by handlers: silmecevabi holds the last delete-confirmation answer, cokhat marks
+    ''' data the linearization check rejects, and LojL holds the logistic limit used when drawing.
     ''' </summary>
-    Dim civip As String
+    Dim silmecevabi As MsgBoxResult
     Dim cokhat As Boolean
     Dim LojL As Decimal
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         If (DataGridView1.SelectedRows.Count > 0) Then
-            civip = MsgBox("May i delete the row?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Permission")
-            ' MsgBox returns a MsgBoxResult, which is stored here as text. Yes (value 6) therefore
-            ' arrives as "6", and any other answer leaves the grid unchanged.
-            If civip = "6" Then
+            silmecevabi = MsgBox("May i delete the row?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Permission")
+            ' Any answer other than Yes leaves the grid unchanged.
+            If silmecevabi = MsgBoxResult.Yes Then
                 ' Only the first selected row is removed, and the fitted values are not
                 ' recomputed.
                 DataGridView1.Rows.Remove(DataGridView1.SelectedRows(0))

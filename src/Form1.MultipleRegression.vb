@@ -399,10 +399,9 @@ Partial Public Class Form1
 
     Private Sub Button7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         If Me.DataGridView3.SelectedRows.Count > 0 Then
-            civip = MsgBox("May i delete the row?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Permission")
+            silmecevabi = MsgBox("May i delete the row?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Permission")
 
-            ' MsgBox returns a MsgBoxResult, which reads "6" for Yes when stored in a String.
-            If civip = "6" Then
+            If silmecevabi = MsgBoxResult.Yes Then
                 ' Only the first selected row is removed, and the results are not recomputed.
                 Me.DataGridView3.Rows.Remove(Me.DataGridView3.SelectedRows(0))
                 MsgBox("You must recalculate the datas", MsgBoxStyle.Information, "Information")
