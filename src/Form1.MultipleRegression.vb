@@ -30,7 +30,7 @@ Partial Public Class Form1
     Friend WithEvents cgakats As System.Windows.Forms.ComboBox
     Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
     Dim lisanspatlamadurumu As Boolean
-    Dim crythmn, crytahmn, crtx, crSSH, crSST, crykare, casio, cryort As Decimal
+    Dim crythmn, crytahmn, crtx, crSSH, crSST, crykare, pivot, cryort As Decimal
 
     Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         If lisanspatlamadurumu = True Then
@@ -99,7 +99,7 @@ Partial Public Class Form1
                     For z = 0 To bagimsiz
                         s(z, z) = 1
                     Next
-                    casio = k(0, 0)
+                    pivot = k(0, 0)
                     For z = 0 To bagimsiz
                         k(0, z) = matrix002(0, z) / matrix002(0, 0)
                         s(0, z) = s(0, z) / matrix002(0, 0)
@@ -113,10 +113,10 @@ Partial Public Class Form1
 
                     Next
                     For m = 1 To bagimsiz
-                        casio = k(m, m)
+                        pivot = k(m, m)
                         For sayac = 0 To bagimsiz
-                            k(m, sayac) = k(m, sayac) / casio
-                            s(m, sayac) = s(m, sayac) / casio
+                            k(m, sayac) = k(m, sayac) / pivot
+                            s(m, sayac) = s(m, sayac) / pivot
                         Next
                     Next
                     ' Gauss-Jordan step for pivot column m. Column m is copied into matrix first,
@@ -137,10 +137,10 @@ Partial Public Class Form1
                             Next
                         Next
                         For csr = 1 To bagimsiz
-                            casio = k(csr, csr)
+                            pivot = k(csr, csr)
                             For csrdeg = 0 To bagimsiz
-                                k(csr, csrdeg) = k(csr, csrdeg) / casio
-                                s(csr, csrdeg) = s(csr, csrdeg) / casio
+                                k(csr, csrdeg) = k(csr, csrdeg) / pivot
+                                s(csr, csrdeg) = s(csr, csrdeg) / pivot
                             Next
                         Next
 

@@ -1576,7 +1576,7 @@ Partial Public Class Form1
                     ' further down. That order differs from the order of the branches above, so
                     ' moving one without the other re-runs the wrong model.
                     Dim korelasyon(21) As Decimal
-                    Dim idida As Integer
+                    Dim sira As Integer
                     ' Each rh.PerformClick re-enters this handler and runs whatever branches are
                     ' checked at that moment. The trial sequence ends only if checking a model
                     ' control clears eniyi.Checked, as it does for radio buttons in one group. The
@@ -1658,10 +1658,10 @@ Partial Public Class Form1
                     ' slot wins. enbbul starts at 0 and enbdenklem is not reset here, so
                     ' enbdenklem is assigned only when some slot holds an R² above 0.
                     enbbul = 0
-                    For idida = 0 To 21
-                        If korelasyon(idida) > enbbul Then
-                            enbbul = korelasyon(idida)
-                            enbdenklem = idida
+                    For sira = 0 To 21
+                        If korelasyon(sira) > enbbul Then
+                            enbbul = korelasyon(sira)
+                            enbdenklem = sira
                         End If
                     Next
                     ' Tab 1 is selected again, after tab 0 was needed for Temelistatistik. The

@@ -5,7 +5,7 @@ Partial Public Class Form1
 
     Dim rvsa, rvsb, rvsx2, rvsxort, rvsxy, rvsy, rvsy2, rvsyort, tsst, tssh, tssr, tsdr, tsdh, tsdt, tmsr, tmsh, tfdegeri, tsyx, cyo, xgay, xgaxy As Decimal
     Dim testhata As Boolean
-    Dim gereksizlabu As Integer
+    Dim aciksekme As Integer
 
 
 #Region "GRAFİKLER"
@@ -28,11 +28,11 @@ Partial Public Class Form1
         If Button4.Enabled = True Then
             ' Remember the current tab, run Button4 with tab 2 and its first inner tab shown, then
             ' go back; the restore must come after PerformClick.
-            gereksizlabu = TabControl1.SelectedIndex
+            aciksekme = TabControl1.SelectedIndex
             TabControl1.SelectTab(2)
             TabControl3.SelectTab(0)
             Button4.PerformClick()
-            TabControl1.SelectTab(gereksizlabu)
+            TabControl1.SelectTab(aciksekme)
         End If
 
         If TabControl1.SelectedIndex = 2 Then
