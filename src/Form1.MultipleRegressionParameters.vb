@@ -64,8 +64,8 @@ Partial Public Class Form1
             " ≠ 0"
         ' Mid reads only the second character of the selection, so "K3" picks row 3 of
         ' DataGridView6 and DataGridView7. Only indexes 0 to 9 can be addressed.
-        cktSkats.Text = DataGridView6.Rows(Convert.ToInt32(Convert.ToDecimal(Mid(cktkats.Text, 2, 1)))).Cells(0).Value()
-        cktTkats.Text = DataGridView7.Rows(Convert.ToInt32(Convert.ToDecimal(Mid(cktkats.Text, 2, 1)))).Cells(0).Value()
+        cktSkats.Text = DataGridView6.Rows(Convert.ToInt32(Mid(cktkats.Text, 2, 1))).Cells(0).Value()
+        cktTkats.Text = DataGridView7.Rows(Convert.ToInt32(Mid(cktkats.Text, 2, 1))).Cells(0).Value()
         ' H(0) is kept only when -T[table] <= T <= T[table]. Falling outside on either side gives
         ' the "consistent" verdict.
         If (-1 * Convert.ToDecimal(cktttablo.Text) <= Convert.ToDecimal(cktTkats.Text)) Then
@@ -226,8 +226,8 @@ Partial Public Class Form1
 
         ' The standard error comes from DataGridView6 and the estimate from DataGridView2. Both
         ' use the row given by the second character of the selection.
-        cgaSkats.Text = DataGridView6.Rows(Convert.ToInt32(Convert.ToDecimal(Mid(cgakats.Text, 2, 1)))).Cells(0).Value()
-        cgaK.Text = DataGridView2.Rows(Convert.ToInt32(Convert.ToDecimal(Mid(cgakats.Text, 2, 1)))).Cells(0).Value
+        cgaSkats.Text = DataGridView6.Rows(Convert.ToInt32(Mid(cgakats.Text, 2, 1))).Cells(0).Value()
+        cgaK.Text = DataGridView2.Rows(Convert.ToInt32(Mid(cgakats.Text, 2, 1))).Cells(0).Value
         cgaAS.Text = Convert.ToDecimal(cgaK.Text) - Convert.ToDecimal(cgatablo.Text) * Convert.ToDecimal(cgaSkats.Text)
         cgaUS.Text = Convert.ToDecimal(cgaK.Text) + Convert.ToDecimal(cgatablo.Text) * Convert.ToDecimal(cgaSkats.Text)
 
