@@ -158,113 +158,116 @@ Partial Public Class Form1
         Grafik.Series("X Values").ChartArea = "ChartArea1"
         Grafik.Series.Add("Regression")
         Grafik.Series("Regression").ChartType = SeriesChartType.Line
+        ' The curve is sampled from the smallest X to the largest in steps of 0.001, whatever the
+        ' row order. For X from 1 to 10 this adds about 9001 points.
+        Dim enkucukx As Double = Convert.ToDecimal(DataGridView1.Rows(0).Cells(0).Value)
+        Dim enbuyukx As Double = enkucukx
+        For i As Integer = 1 To DataGridView1.RowCount - 2
+            enkucukx = Math.Min(enkucukx, Convert.ToDecimal(DataGridView1.Rows(i).Cells(0).Value))
+            enbuyukx = Math.Max(enbuyukx, Convert.ToDecimal(DataGridView1.Rows(i).Cells(0).Value))
+        Next
         If kuv.Checked = True Then
-            ' The curve is sampled from the first row's X to the last row's X in steps of 0.001,
-            ' so X must be sorted ascending. For X from 1 to 10 this adds about 9001 points. If
-            ' the first X is greater than the last, no points are added and model keeps its
-            ' previous text. With only the entry row present, Rows(RowCount - 2) is Rows(-1) and
-            ' throws.
-            For i As Double = Convert.ToDecimal(DataGridView1.Rows(0).Cells(0).Value) To Convert.ToDecimal(DataGridView1.Rows(DataGridView1.RowCount - 2).Cells(0).Value) Step 0.001
+            For i As Double = enkucukx To enbuyukx Step 0.001
                 Grafik.Series("Regression").Points.AddXY(i, Convert.ToDecimal(ra.Text) * i ^ Convert.ToDecimal(rb.Text))
                 model.Text = "Power Regression Model"
             Next
         ElseIf tkuv.Checked = True Then
-            For i As Double = Convert.ToDecimal(DataGridView1.Rows(0).Cells(0).Value) To Convert.ToDecimal(DataGridView1.Rows(DataGridView1.RowCount - 2).Cells(0).Value) Step 0.001
+            For i As Double = enkucukx To enbuyukx Step 0.001
                 Grafik.Series("Regression").Points.AddXY(i, Convert.ToDecimal(ra.Text) * Convert.ToDecimal(rb.Text) ^ i)
                 model.Text = "Modified Power Regression Model"
             Next
         ElseIf ustel.Checked = True Then
-            For i As Double = Convert.ToDecimal(DataGridView1.Rows(0).Cells(0).Value) To Convert.ToDecimal(DataGridView1.Rows(DataGridView1.RowCount - 2).Cells(0).Value) Step 0.001
+            For i As Double = enkucukx To enbuyukx Step 0.001
                 Grafik.Series("Regression").Points.AddXY(i, Convert.ToDecimal(ra.Text) * Exp(Convert.ToDecimal(rb.Text) * i))
                 model.Text = "Exponential Regression Model"
             Next
         ElseIf tustel.Checked = True Then
-            For i As Double = Convert.ToDecimal(DataGridView1.Rows(0).Cells(0).Value) To Convert.ToDecimal(DataGridView1.Rows(DataGridView1.RowCount - 2).Cells(0).Value) Step 0.001
+            For i As Double = enkucukx To enbuyukx Step 0.001
                 Grafik.Series("Regression").Points.AddXY(i, Convert.ToDecimal(ra.Text) * Exp(Convert.ToDecimal(rb.Text) / i))
                 model.Text = "Modified Exponential Regression Model"
             Next
         ElseIf log.Checked = True Then
-            For i As Double = Convert.ToDecimal(DataGridView1.Rows(0).Cells(0).Value) To Convert.ToDecimal(DataGridView1.Rows(DataGridView1.RowCount - 2).Cells(0).Value) Step 0.001
+            For i As Double = enkucukx To enbuyukx Step 0.001
                 Grafik.Series("Regression").Points.AddXY(i, Convert.ToDecimal(ra.Text) + Convert.ToDecimal(rb.Text) * Math.Log(i))
                 model.Text = "Logarithim Regression Model"
             Next
         ElseIf tlog.Checked = True Then
-            For i As Double = Convert.ToDecimal(DataGridView1.Rows(0).Cells(0).Value) To Convert.ToDecimal(DataGridView1.Rows(DataGridView1.RowCount - 2).Cells(0).Value) Step 0.001
+            For i As Double = enkucukx To enbuyukx Step 0.001
                 Grafik.Series("Regression").Points.AddXY(i, 1 / (Convert.ToDecimal(ra.Text) + Convert.ToDecimal(rb.Text) * Math.Log(i)))
                 model.Text = "Reciprocal Logarithim Regression Model"
             Next
         ElseIf buhar.Checked = True Then
-            For i As Double = Convert.ToDecimal(DataGridView1.Rows(0).Cells(0).Value) To Convert.ToDecimal(DataGridView1.Rows(DataGridView1.RowCount - 2).Cells(0).Value) Step 0.001
+            For i As Double = enkucukx To enbuyukx Step 0.001
                 Grafik.Series("Regression").Points.AddXY(i, Exp(Convert.ToDecimal(ra.Text) + Convert.ToDecimal(rb.Text) / i + Convert.ToDecimal(rc.Text) * Math.Log(i)))
                 model.Text = "Vapour Pressure Regression Model"
             Next
         ElseIf mmk.Checked = True Then
-            For i As Double = Convert.ToDecimal(DataGridView1.Rows(0).Cells(0).Value) To Convert.ToDecimal(DataGridView1.Rows(DataGridView1.RowCount - 2).Cells(0).Value) Step 0.001
+            For i As Double = enkucukx To enbuyukx Step 0.001
                 Grafik.Series("Regression").Points.AddXY(i, Convert.ToDecimal(ra.Text) * i / (Convert.ToDecimal(rb.Text) + i))
                 model.Text = "Michaelis-Menten Regression Model"
             Next
         ElseIf karesel.Checked = True Then
-            For i As Double = Convert.ToDecimal(DataGridView1.Rows(0).Cells(0).Value) To Convert.ToDecimal(DataGridView1.Rows(DataGridView1.RowCount - 2).Cells(0).Value) Step 0.001
+            For i As Double = enkucukx To enbuyukx Step 0.001
                 Grafik.Series("Regression").Points.AddXY(i, Convert.ToDecimal(ra.Text) + Convert.ToDecimal(rb.Text) * i + Convert.ToDecimal(rc.Text) * i ^ 2)
                 model.Text = "Quadratic Regression Model"
             Next
         ElseIf geo.Checked = True Then
-            For i As Double = Convert.ToDecimal(DataGridView1.Rows(0).Cells(0).Value) To Convert.ToDecimal(DataGridView1.Rows(DataGridView1.RowCount - 2).Cells(0).Value) Step 0.001
+            For i As Double = enkucukx To enbuyukx Step 0.001
                 Grafik.Series("Regression").Points.AddXY(i, Convert.ToDecimal(ra.Text) * i ^ (Convert.ToDecimal(rb.Text) * i))
                 model.Text = "Geometric Regression Model"
             Next
         ElseIf tgeo.Checked = True Then
-            For i As Double = Convert.ToDecimal(DataGridView1.Rows(0).Cells(0).Value) To Convert.ToDecimal(DataGridView1.Rows(DataGridView1.RowCount - 2).Cells(0).Value) Step 0.001
+            For i As Double = enkucukx To enbuyukx Step 0.001
                 Grafik.Series("Regression").Points.AddXY(i, Convert.ToDecimal(ra.Text) * i ^ (Convert.ToDecimal(rb.Text) / i))
                 model.Text = "Modified Geometric Regression Model"
             Next
         ElseIf kok.Checked = True Then
-            For i As Double = Convert.ToDecimal(DataGridView1.Rows(0).Cells(0).Value) To Convert.ToDecimal(DataGridView1.Rows(DataGridView1.RowCount - 2).Cells(0).Value) Step 0.001
+            For i As Double = enkucukx To enbuyukx Step 0.001
                 Grafik.Series("Regression").Points.AddXY(i, Convert.ToDecimal(ra.Text) * Convert.ToDecimal(rb.Text) ^ (1 / i))
                 model.Text = "Root Regression Model"
             Next
         ElseIf hoerl.Checked = True Then
-            For i As Double = Convert.ToDecimal(DataGridView1.Rows(0).Cells(0).Value) To Convert.ToDecimal(DataGridView1.Rows(DataGridView1.RowCount - 2).Cells(0).Value) Step 0.001
+            For i As Double = enkucukx To enbuyukx Step 0.001
                 Grafik.Series("Regression").Points.AddXY(i, Convert.ToDecimal(ra.Text) * Convert.ToDecimal(rb.Text) ^ i * i ^ Convert.ToDecimal(rc.Text))
                 model.Text = "Hoerl Regression Model"
             Next
         ElseIf thoerl.Checked = True Then
-            For i As Double = Convert.ToDecimal(DataGridView1.Rows(0).Cells(0).Value) To Convert.ToDecimal(DataGridView1.Rows(DataGridView1.RowCount - 2).Cells(0).Value) Step 0.001
+            For i As Double = enkucukx To enbuyukx Step 0.001
                 Grafik.Series("Regression").Points.AddXY(i, Convert.ToDecimal(ra.Text) * Convert.ToDecimal(rb.Text) ^ (1 / i) * i ^ Convert.ToDecimal(rc.Text))
                 model.Text = "Modified Hoerl Regression Model"
             Next
         ElseIf kars.Checked = True Then
-            For i As Double = Convert.ToDecimal(DataGridView1.Rows(0).Cells(0).Value) To Convert.ToDecimal(DataGridView1.Rows(DataGridView1.RowCount - 2).Cells(0).Value) Step 0.001
+            For i As Double = enkucukx To enbuyukx Step 0.001
                 Grafik.Series("Regression").Points.AddXY(i, 1 / (Convert.ToDecimal(ra.Text) + Convert.ToDecimal(rb.Text) * i))
                 model.Text = "Reciprocal Regression Model"
             Next
         ElseIf karskare.Checked = True Then
-            For i As Double = Convert.ToDecimal(DataGridView1.Rows(0).Cells(0).Value) To Convert.ToDecimal(DataGridView1.Rows(DataGridView1.RowCount - 2).Cells(0).Value) Step 0.001
+            For i As Double = enkucukx To enbuyukx Step 0.001
                 Grafik.Series("Regression").Points.AddXY(i, 1 / (Convert.ToDecimal(ra.Text) + Convert.ToDecimal(rb.Text) * i + Convert.ToDecimal(rc.Text) * i ^ 2))
                 model.Text = "Reciprocal Quadratic Regression Model"
             Next
         ElseIf hiper.Checked = True Then
-            For i As Double = Convert.ToDecimal(DataGridView1.Rows(0).Cells(0).Value) To Convert.ToDecimal(DataGridView1.Rows(DataGridView1.RowCount - 2).Cells(0).Value) Step 0.001
+            For i As Double = enkucukx To enbuyukx Step 0.001
                 Grafik.Series("Regression").Points.AddXY(i, Convert.ToDecimal(ra.Text) + Convert.ToDecimal(rb.Text) / (i))
                 model.Text = "Hyperbolic Regression Model"
             Next
         ElseIf isik.Checked = True Then
-            For i As Double = Convert.ToDecimal(DataGridView1.Rows(0).Cells(0).Value) To Convert.ToDecimal(DataGridView1.Rows(DataGridView1.RowCount - 2).Cells(0).Value) Step 0.001
+            For i As Double = enkucukx To enbuyukx Step 0.001
                 Grafik.Series("Regression").Points.AddXY(i, Convert.ToDecimal(ra.Text) + Convert.ToDecimal(rb.Text) * i + Convert.ToDecimal(rc.Text) / i ^ 2)
                 model.Text = "Heat Capacity Regression Model"
             Next
         ElseIf loj.Checked = True Then
             LojL = 0
             For i = 0 To DataGridView1.RowCount - 2
-                ' LojL ends as the largest X plus 100 and serves as the upper limit of the
-                ' logistic curve. With X up to 50, LojL is 150 and the curve is 150 / (1 + e^(a +
-                ' b·x)). Because it starts from 0, all-negative X gives a limit of 100.
-                If LojL < DataGridView1.Rows(i).Cells(0).Value Then
-                    LojL = DataGridView1.Rows(i).Cells(0).Value
+                ' LojL ends as the largest Y plus 100 and serves as the upper limit of the
+                ' logistic curve. With Y up to 50, LojL is 150 and the curve is 150 / (1 + e^(a +
+                ' b·x)). Because it starts from 0, all-negative Y gives a limit of 100.
+                If LojL < DataGridView1.Rows(i).Cells(1).Value Then
+                    LojL = DataGridView1.Rows(i).Cells(1).Value
                 End If
             Next
             LojL = LojL + 100
-            For i As Double = Convert.ToDecimal(DataGridView1.Rows(0).Cells(0).Value) To Convert.ToDecimal(DataGridView1.Rows(DataGridView1.RowCount - 2).Cells(0).Value) Step 0.001
+            For i As Double = enkucukx To enbuyukx Step 0.001
                 ' These text boxes are combined by late-bound arithmetic. rb.Text times i becomes
                 ' a Double, so adding ra.Text to it is numeric addition rather than string
                 ' joining.
@@ -272,17 +275,17 @@ Partial Public Class Form1
                 model.Text = "Logistic Regression Model"
             Next
         ElseIf buyuyen.Checked = True Then
-            For i As Double = Convert.ToDecimal(DataGridView1.Rows(0).Cells(0).Value) To Convert.ToDecimal(DataGridView1.Rows(DataGridView1.RowCount - 2).Cells(0).Value) Step 0.001
+            For i As Double = enkucukx To enbuyukx Step 0.001
                 Grafik.Series("Regression").Points.AddXY(i, Exp(ra.Text + rb.Text * i))
                 model.Text = "Growth Regression Model"
             Next
         ElseIf sreg.Checked = True Then
-            For i As Double = Convert.ToDecimal(DataGridView1.Rows(0).Cells(0).Value) To Convert.ToDecimal(DataGridView1.Rows(DataGridView1.RowCount - 2).Cells(0).Value) Step 0.001
+            For i As Double = enkucukx To enbuyukx Step 0.001
                 Grafik.Series("Regression").Points.AddXY(i, Exp(ra.Text + rb.Text / (i)))
                 model.Text = "S Regression Model"
             Next
         Else
-            For i As Double = Convert.ToDecimal(DataGridView1.Rows(0).Cells(0).Value) To Convert.ToDecimal(DataGridView1.Rows(DataGridView1.RowCount - 2).Cells(0).Value) Step 0.001
+            For i As Double = enkucukx To enbuyukx Step 0.001
                 ' The default branch reads dra and drb rather than ra and rb.
                 Grafik.Series("Regression").Points.AddXY(i, Convert.ToDecimal(dra.Text) + Convert.ToDecimal(drb.Text) * i)
                 model.Text = "Linear Regression Model"

@@ -380,7 +380,7 @@ Partial Public Class Form1
                     rrkare.Text = ((Convert.ToDecimal(xxyy) - Convert.ToDecimal(n.Text) * Convert.ToDecimal(xxo) * Convert.ToDecimal(yyo)) ^ 2) / (xxgicik * yygicik)
                     rr.Text = (Convert.ToDecimal(rrkare.Text) ^ 0.5) * rbninisareti
 
-                    rd.Text = "Y= " & ra.Text & " + ln(X*" & rb.Text & ")"
+                    rd.Text = "Y= " & ra.Text & " + " & rb.Text & "*ln(X)"
                     rrkareyorum.Text = "Variation in Dependent variable (" & DataGridView1.Columns(1).HeaderText & ") is explained by the variation of independent variable (" & DataGridView1.Columns(0).HeaderText & ") with %" & (100 * rrkare.Text) & " precision."
 
                     rvsy2 = yy2  '\
@@ -451,7 +451,7 @@ Partial Public Class Form1
                     rrkare.Text = ((Convert.ToDecimal(xxyy) - Convert.ToDecimal(n.Text) * Convert.ToDecimal(xxo) * Convert.ToDecimal(yyo)) ^ 2) / (xxgicik * yygicik)
                     rr.Text = (Convert.ToDecimal(rrkare.Text) ^ 0.5) * rbninisareti
 
-                    rd.Text = "Y= 1/(" & ra.Text & " + ln(X*" & rb.Text & "))"
+                    rd.Text = "Y= 1/(" & ra.Text & " + " & rb.Text & "*ln(X))"
                     rrkareyorum.Text = "Variation in Dependent variable (" & DataGridView1.Columns(1).HeaderText & ") is explained by the variation of independent variable (" & DataGridView1.Columns(0).HeaderText & ") with %" & (100 * rrkare.Text) & " precision."
 
 
@@ -522,7 +522,7 @@ Partial Public Class Form1
                     rrkare.Text = ((Convert.ToDecimal(xxyy) - Convert.ToDecimal(n.Text) * Convert.ToDecimal(xxo) * Convert.ToDecimal(yyo)) ^ 2) / (xxgicik * yygicik)
                     rr.Text = (Convert.ToDecimal(rrkare.Text) ^ 0.5) * rbninisareti
 
-                    rd.Text = "Y= (" & ra.Text & "*" & rb.Text & ")^(1/x)"
+                    rd.Text = "Y= " & ra.Text & "*" & rb.Text & "^(1/x)"
                     rrkareyorum.Text = "Variation in Dependent variable (" & DataGridView1.Columns(1).HeaderText & ") is explained by the variation of independent variable (" & DataGridView1.Columns(0).HeaderText & ") with %" & (100 * rrkare.Text) & " precision."
 
                     rvsy2 = yy2  '\
@@ -735,8 +735,9 @@ Partial Public Class Form1
                     rd.Text = "Y = e^(" & coka & " + " & cokb & "/x + " & cokc & "*ln x)"
 
                     Dim satir2 As Integer
+                    rvsy2 = 0
                     For satir2 = 0 To DataGridView1.RowCount - 2
-                        rvsy2 += DataGridView3.Rows(satir2).Cells(0).Value
+                        rvsy2 += DataGridView3.Rows(satir2).Cells(0).Value ^ 2
                     Next
                     ' cn, cy, cx1y, cx2y, cka, ckb and ckc are read after Button3 has run and
                     ' before Button4 runs.
@@ -799,8 +800,9 @@ Partial Public Class Form1
                     rd.Text = "Y = " & coka & " + " & cokb & "*x +" & cokc & "*x^2"
 
                     Dim satir2 As Integer
+                    rvsy2 = 0
                     For satir2 = 0 To DataGridView1.RowCount - 2
-                        rvsy2 += DataGridView3.Rows(satir2).Cells(0).Value
+                        rvsy2 += DataGridView3.Rows(satir2).Cells(0).Value ^ 2
                     Next
                     rvsn = cn
                     rvsyort = cy / cn
@@ -1005,8 +1007,9 @@ Partial Public Class Form1
                     rd.Text = "Y = " & ra.Text & "*(" & rb.Text & "^x)*x^" & rc.Text
 
                     Dim satir2 As Integer
+                    rvsy2 = 0
                     For satir2 = 0 To DataGridView1.RowCount - 2
-                        rvsy2 += DataGridView3.Rows(satir2).Cells(0).Value
+                        rvsy2 += DataGridView3.Rows(satir2).Cells(0).Value ^ 2
                     Next
                     rvsn = cn
                     rvsyort = cy / cn
@@ -1067,8 +1070,9 @@ Partial Public Class Form1
                     rrkare.Text = cokrkare
                     rd.Text = "Y = " & ra.Text & "*(" & rb.Text & "^(1/x))*x^" & rc.Text
                     Dim satir2 As Integer
+                    rvsy2 = 0
                     For satir2 = 0 To DataGridView1.RowCount - 2
-                        rvsy2 += DataGridView3.Rows(satir2).Cells(0).Value
+                        rvsy2 += DataGridView3.Rows(satir2).Cells(0).Value ^ 2
                     Next
                     rvsn = cn
                     rvsyort = cy / cn
@@ -1129,8 +1133,9 @@ Partial Public Class Form1
                     rd.Text = "Y = 1/(" & coka & " + " & cokb & "*x + " & cokc & "*x^2)"
 
                     Dim satir2 As Integer
+                    rvsy2 = 0
                     For satir2 = 0 To DataGridView1.RowCount - 2
-                        rvsy2 += DataGridView3.Rows(satir2).Cells(0).Value
+                        rvsy2 += DataGridView3.Rows(satir2).Cells(0).Value ^ 2
                     Next
                     rvsn = cn
                     rvsyort = cy / cn
@@ -1190,8 +1195,9 @@ Partial Public Class Form1
                     rd.Text = "Y = " & coka & " + " & cokb & "*x + " & cokc & "/(x^2)"
 
                     Dim satir2 As Integer
+                    rvsy2 = 0
                     For satir2 = 0 To DataGridView1.RowCount - 2
-                        rvsy2 += DataGridView3.Rows(satir2).Cells(0).Value
+                        rvsy2 += DataGridView3.Rows(satir2).Cells(0).Value ^ 2
                     Next
                     rvsn = cn
                     rvsyort = cy / cn
@@ -1337,19 +1343,18 @@ Partial Public Class Form1
                             Next
                         Next
                         Dim satirx As Integer
-                        ' LojL becomes the largest X, starting from 0, so if every X is at or
+                        ' LojL becomes the largest Y, starting from 0, so if every Y is at or
                         ' below 0 it stays 0.
                         LojL = 0
                         For satirx = 0 To DataGridView1.RowCount - 2
-                            If LojL < DataGridView1.Rows(satirx).Cells(0).Value Then
-                                LojL = DataGridView1.Rows(satirx).Cells(0).Value
+                            If LojL < DataGridView1.Rows(satirx).Cells(1).Value Then
+                                LojL = DataGridView1.Rows(satirx).Cells(1).Value
                             End If
                         Next
                         Dim satir4 As Integer
                         For satir4 = 0 To DataGridView1.RowCount - 2
-                            ' For the log argument to stay above 0, each Y must satisfy 0 < Y <
-                            ' LojL + 100. Example: LojL = 20 and Y = 40 give ln(120/40 - 1) = ln 2
-                            ' = 0.693.
+                            ' The log argument stays above 0 for each Y with 0 < Y < LojL + 100.
+                            ' Example: LojL = 20 and Y = 10 give ln(120/10 - 1) = ln 11 = 2.398.
                             DataGridView1.Rows(satir4).Cells(1).Value = Math.Log((LojL + 100) / Convert.ToDecimal(DataGridView1.Rows(satir4).Cells(1).Value) - 1)
                             ' X is only rewritten as a Decimal; this model is linear in X.
                             DataGridView1.Rows(satir4).Cells(0).Value = Convert.ToDecimal(DataGridView1.Rows(satir4).Cells(0).Value)
@@ -1366,7 +1371,7 @@ Partial Public Class Form1
                         rb.Text = cokb
                         rr.Text = cokr
                         rrkare.Text = cokrkare
-                        rd.Text = "Y = (e^(" & ra.Text & " + " & rb.Text & " * x ) ) / ( 1 + e^( " & ra.Text & " + " & rb.Text & " * x ) )"
+                        rd.Text = "Y = " & (LojL + 100) & " / ( 1 + e^( " & ra.Text & " + " & rb.Text & " * x ) )"
 
                         rvsy2 = ykare.Text
                         rvsn = n.Text

@@ -67,13 +67,13 @@ Partial Public Class Form1
         If loj.Checked = True Then
             ydegeri = girdiY
             LojL = 0
-            ' The limit L is the largest value in the first grid column plus 100. The loop leaves
-            ' out the last row, which is the new-entry row when the grid allows adding rows. If no
-            ' value is above 0, L stays 0 and becomes 100.
+            ' The limit L is the largest value in the second grid column (Y) plus 100. The loop
+            ' leaves out the last row, which is the new-entry row when the grid allows adding rows.
+            ' If no value is above 0, L stays 0 and becomes 100.
             For i As Integer = 0 To DataGridView1.RowCount - 2
 
-                If LojL < DataGridView1.Rows(i).Cells(0).Value Then
-                    LojL = DataGridView1.Rows(i).Cells(0).Value
+                If LojL < DataGridView1.Rows(i).Cells(1).Value Then
+                    LojL = DataGridView1.Rows(i).Cells(1).Value
                 End If
 
             Next
@@ -194,8 +194,8 @@ Partial Public Class Form1
             LojL = 0
             For i As Integer = 0 To DataGridView1.RowCount - 2
 
-                If LojL < DataGridView1.Rows(i).Cells(0).Value Then
-                    LojL = DataGridView1.Rows(i).Cells(0).Value
+                If LojL < DataGridView1.Rows(i).Cells(1).Value Then
+                    LojL = DataGridView1.Rows(i).Cells(1).Value
                 End If
 
             Next

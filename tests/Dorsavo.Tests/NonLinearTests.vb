@@ -24,7 +24,8 @@ Public Class NonLinearTests
             Case "karskare" : Return Function(x) 1 / (a + b * x + c * x ^ 2)
             Case "isik" : Return Function(x) a + b * x + c / x ^ 2
             Case "mmk" : Return Function(x) a * x / (b + x)
-            Case "loj" : Return Function(x) (7 + 100) / (1 + Math.Exp(a + b * x))
+            ' The logistic limit is the largest Y, here at X = 2, plus 100.
+            Case "loj" : Return Function(x) 100 * (1 + Math.Exp(-a - 2 * b)) / (1 + Math.Exp(a + b * x))
             Case "buyuyen" : Return Function(x) Math.Exp(a + b * x)
             Case "sreg" : Return Function(x) Math.Exp(a + b / x)
         End Select
@@ -50,7 +51,7 @@ Public Class NonLinearTests
     <InlineData("karskare", 1, 2, 0.5)>
     <InlineData("isik", 1, 2, 3)>
     <InlineData("mmk", 5, 2, 0)>
-    <InlineData("loj", 1, 0.5, 0)>
+    <InlineData("loj", -1, 0.3, 0)>
     <InlineData("buyuyen", 1, 0.5, 0)>
     <InlineData("sreg", 1, 2, 0)>
     Public Sub Model_FitsTheConstantsOfExactData(ByVal model As String, ByVal a As Double, ByVal b As Double, ByVal c As Double)
@@ -63,6 +64,18 @@ Public Class NonLinearTests
                         Assert.Contains(f.ra.Text, f.rd.Text)
                         Assert.Contains(f.rb.Text, f.rd.Text)
                         Assert.NotNull(f.PictureBox2.Image)
+                    End Sub)
+    End Sub
+
+    <Theory>
+    <InlineData("log", "Y= {0} + {1}*ln(X)")>
+    <InlineData("tlog", "Y= 1/({0} + {1}*ln(X))")>
+    <InlineData("kok", "Y= {0}*{1}^(1/x)")>
+    <InlineData("loj", "Y = {2} / ( 1 + e^( {0} + {1} * x ) )")>
+    Public Sub Equation_ReadsAsTheFittedModel(ByVal model As String, ByVal shape As String)
+        Program.Run(Sub(f)
+                        Program.Fit(f, model, Rows(Formula(model, 1, 0.5, 0)))
+                        Assert.Equal(String.Format(shape, f.ra.Text, f.rb.Text, CDec(f.DataGridView1.Rows(0).Cells(1).Value) + 100), f.rd.Text)
                     End Sub)
     End Sub
 
@@ -134,6 +147,11 @@ Public Class NonLinearTests
                         Assert.True(egri.Count > 1000)
                         Assert.Equal(3 * 4.5 ^ 2, egri.First(Function(p) Math.Abs(p.XValue - 4.5) < 0.0001).YValues(0), 3)
                         Assert.Equal("Power Regression Model", f.model.Text)
+                        Program.Fit(f, "kuv", Rows(Formula("kuv", 3, 2, 0)).Reverse().ToArray())
+                        Program.ClickTab(f.TabControl1, 3)
+                        egri = f.Grafik.Series("Regression").Points
+                        Assert.Equal(2.0, egri.First().XValue)
+                        Assert.Equal(7.0, egri.Last().XValue, 2)
                     End Sub)
     End Sub
 
