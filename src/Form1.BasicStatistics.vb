@@ -35,7 +35,7 @@ Partial Public Class Form1
                         ' The text box itself is the running total. With Option Strict off, String
                         ' + Double adds numerically and the sum is written back as text, so each
                         ' step round-trips through the current culture's number format. A Nothing
-                        ' cell value converts to 0; text that isn't a number throws.
+                        ' cell value converts to 0; the grid refuses text that isn't a number.
                         xkare.Text += (Convert.ToDouble(Convert.ToDecimal(DataGridView1.Rows(i).Cells(0).Value))) ^ 2
                     Next
 

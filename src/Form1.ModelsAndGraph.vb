@@ -118,8 +118,7 @@ Partial Public Class Form1
         ' The last grid row is treated as the blank entry row, so loops stop at RowCount - 2. A
         ' grid holding only that row skips both scans.
         For i = 0 To Val(DataGridView1.RowCount) - 2
-            ' An empty cell converts to 0 and is flagged like a typed 0. Text that is not a number
-            ' throws here.
+            ' An empty cell converts to 0 and is flagged like a typed 0.
             If Convert.ToDecimal(DataGridView1.Rows(i).Cells(0).Value) = 0 Or Convert.ToDecimal(DataGridView1.Rows(i).Cells(0).Value) = 1 Then
                 cokhat = True
             End If

@@ -409,9 +409,11 @@ Partial Public Class Form1
     End Sub
     Dim bagimsiz As Integer
     Private Sub Button2_Click_1(ByVal sender As Object, ByVal e As EventArgs) Handles Button2.Click
-        ' The InputBox result is converted to Integer implicitly. Cancel returns an empty string,
-        ' and that or any non-numeric text throws InvalidCastException.
-        bagimsiz = InputBox("Enter Independent Variable(X) Count:", "Multiple Regression")
+        ' Cancel returns an empty string; that or any text that is not a whole number ends the
+        ' handler and leaves the grid and the count as they were.
+        Dim girdi As Integer
+        If Not Integer.TryParse(InputBox("Enter Independent Variable(X) Count:", "Multiple Regression"), girdi) Then Exit Sub
+        bagimsiz = girdi
         ' A count of 1 or less is sent to the single-variable tab, and the grid and buttons stay
         ' unchanged.
         If bagimsiz <= 1 Then

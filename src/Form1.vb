@@ -98,4 +98,13 @@ Partial Public Class Form1
         End If
     End Sub
 
+    ''' <summary>
+    ''' Every calculation converts the cells of both input grids to numbers, so text that is not a
+    ''' number is refused when its cell is left. An empty cell still counts as 0.
+    ''' </summary>
+    Private Sub DataGridView1_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles DataGridView1.CellValidating, DataGridView3.CellValidating
+        Dim sayi As Decimal
+        If e.FormattedValue <> "" AndAlso Not Decimal.TryParse(e.FormattedValue, sayi) Then e.Cancel = True
+    End Sub
+
 End Class

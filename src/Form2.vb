@@ -404,9 +404,9 @@ Public Class Form2
                             End If
                         End If
                         For p = 1 To duzveri.ColumnCount
-                            ' Decimal division by a zero cell throws DivideByZeroException. Rows
-                            ' processed before that keep their new values.
-                            If islemdegiskeni.SelectedIndex = p Then duzveri.Rows(i).Cells(j).Value = (Convert.ToDecimal(DataGridView1.Rows(i).Cells(p - 1).Value) / Convert.ToDecimal(duzveri.Rows(i).Cells(j).Value))
+                            ' Divided as Double, as with 'k': a zero cell gives infinity, not an
+                            ' exception that would stop the rows after it.
+                            If islemdegiskeni.SelectedIndex = p Then duzveri.Rows(i).Cells(j).Value = (Convert.ToDecimal(DataGridView1.Rows(i).Cells(p - 1).Value) / Convert.ToDouble(duzveri.Rows(i).Cells(j).Value))
                         Next
                     End If
                 Next
@@ -446,7 +446,7 @@ Public Class Form2
                             End If
                         End If
                         For p = 1 To duzveri.ColumnCount
-                            If islemdegiskeni.SelectedIndex = p Then duzveri.Rows(i).Cells(j).Value = (Convert.ToDecimal(duzveri.Rows(i).Cells(j).Value) / Convert.ToDecimal(DataGridView1.Rows(i).Cells(p - 1).Value))
+                            If islemdegiskeni.SelectedIndex = p Then duzveri.Rows(i).Cells(j).Value = (Convert.ToDecimal(duzveri.Rows(i).Cells(j).Value) / Convert.ToDouble(DataGridView1.Rows(i).Cells(p - 1).Value))
                         Next
                     End If
                 Next

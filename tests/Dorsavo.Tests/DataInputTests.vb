@@ -21,6 +21,13 @@ Public Class DataInputTests
                         Program.Type(f.DataGridView1, "-100004 2", "-100002 4,1", "-100001 5,9")
                         f.Temelistatistik.PerformClick()
                         Assert.Equal({"-100001", "-100004"}, {f.TextBox1.Text, f.enkx.Text})
+                        ' Text that is not a number keeps the user in its cell.
+                        f.DataGridView1.CurrentCell = f.DataGridView1.Rows(1).Cells(0)
+                        f.DataGridView1.BeginEdit(True)
+                        f.DataGridView1.EditingControl.Text = "abc"
+                        f.DataGridView1.CurrentCell = f.DataGridView1.Rows(1).Cells(1)
+                        f.Temelistatistik.PerformClick()
+                        f.DataGridView1.CancelEdit()
                         Assert.Equal(1.2472, CDbl(f.ssapmax.Text), 3)
                     End Sub)
     End Sub
@@ -147,6 +154,15 @@ Public Class DataInputTests
                                    d.veridegistir.PerformClick()
                                    d.Kaydet.PerformClick()
                                    Assert.Equal({6.25D, 25D, 56.25D}, Enumerable.Range(0, 3).Select(Function(i) CDec(f.DataGridView1.Rows(i).Cells(0).Value)))
+                                   f.DataGridView1.Rows(1).Cells(1).Value = "0"
+                                   f.veriduzenle.PerformClick()
+                                   d = Dorsavo.My.MyProject.Forms.Form2
+                                   d.duzdegisken.SelectedIndex = 1
+                                   d.islemdegiskeni.SelectedIndex = 1
+                                   d.islemler.SelectedIndex = 18
+                                   d.veridegistir.PerformClick()
+                                   Assert.Equal({6.25 / 2.1, Double.PositiveInfinity, 56.25 / 6.2}, Enumerable.Range(0, 3).Select(Function(i) CDbl(d.duzveri.Rows(i).Cells(1).Value)))
+                                   d.Close()
                                End Sub)
         Assert.Contains(seen, Function(m) m.Contains("Please enter parameter 'k'"))
     End Sub
